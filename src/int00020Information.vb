@@ -1,0 +1,3 @@
+Partial Public Class int00020Information
+    Inherits smartScreenBase
+End Class

@@ -1,0 +1,3 @@
+Partial Public Class int00030logInformation
+    Inherits smartScreenBase
+End Class

@@ -1,0 +1,415 @@
+Partial Class int20042ExportSetting
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponentPart6()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(int20042ExportSetting))
+        Me.GridColumn13.AppearanceCell.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Default
+        Me.GridColumn13.AppearanceHeader.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        Me.GridColumn13.AppearanceHeader.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Default
+        Me.GridColumn13.AppearanceHeader.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.Default
+        Me.GridColumn13.AppearanceHeader.TextOptions.Trimming = DevExpress.Utils.Trimming.Default
+        Me.GridColumn13.AppearanceHeader.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Default
+        Me.GridColumn13.AppearanceHeader.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Default
+        Me.GridColumn13.Caption = "DATA_TYPE"
+        Me.GridColumn13.FieldName = "DATA_TYPE"
+        Me.GridColumn13.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.Value
+        Me.GridColumn13.Fixed = DevExpress.XtraGrid.Columns.FixedStyle.None
+        Me.GridColumn13.GroupInterval = DevExpress.XtraGrid.ColumnGroupInterval.Default
+        Me.GridColumn13.ImageAlignment = System.Drawing.StringAlignment.Near
+        Me.GridColumn13.Name = "GridColumn13"
+        Me.GridColumn13.OptionsColumn.AllowGroup = DevExpress.Utils.DefaultBoolean.[Default]
+        Me.GridColumn13.OptionsColumn.AllowMerge = DevExpress.Utils.DefaultBoolean.[Default]
+        Me.GridColumn13.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[Default]
+        Me.GridColumn13.OptionsFilter.AutoFilterCondition = DevExpress.XtraGrid.Columns.AutoFilterCondition.Default
+        Me.GridColumn13.OptionsFilter.FilterPopupMode = DevExpress.XtraGrid.Columns.FilterPopupMode.Default
+        Me.GridColumn13.OptionsFilter.ImmediateUpdatePopupDateFilterOnCheck = DevExpress.Utils.DefaultBoolean.[Default]
+        Me.GridColumn13.OptionsFilter.ImmediateUpdatePopupDateFilterOnDateChange = DevExpress.Utils.DefaultBoolean.[Default]
+        Me.GridColumn13.ShowButtonMode = DevExpress.XtraGrid.Views.Base.ShowButtonModeEnum.Default
+        Me.GridColumn13.SortMode = DevExpress.XtraGrid.ColumnSortMode.Default
+        Me.GridColumn13.UnboundType = DevExpress.Data.UnboundColumnType.Bound
+        Me.GridColumn14.AppearanceCell.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        Me.GridColumn14.AppearanceCell.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Default
+        Me.GridColumn14.AppearanceCell.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.Default
+        Me.GridColumn14.AppearanceCell.TextOptions.Trimming = DevExpress.Utils.Trimming.Default
+        Me.GridColumn14.AppearanceCell.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Default
+        Me.GridColumn14.AppearanceCell.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Default
+        Me.GridColumn14.AppearanceHeader.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        Me.GridColumn14.AppearanceHeader.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Default
+        Me.GridColumn14.AppearanceHeader.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.Default
+        Me.GridColumn14.AppearanceHeader.TextOptions.Trimming = DevExpress.Utils.Trimming.Default
+        Me.GridColumn14.AppearanceHeader.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Default
+        Me.GridColumn14.AppearanceHeader.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Default
+        Me.GridColumn14.Caption = "CHARACTER_MAXIMUM_LENGTH"
+        Me.GridColumn14.FieldName = "CHARACTER_MAXIMUM_LENGTH"
+        Me.GridColumn14.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.Value
+        Me.GridColumn14.Fixed = DevExpress.XtraGrid.Columns.FixedStyle.None
+        Me.GridColumn14.GroupInterval = DevExpress.XtraGrid.ColumnGroupInterval.Default
+        Me.GridColumn14.ImageAlignment = System.Drawing.StringAlignment.Near
+        Me.GridColumn14.Name = "GridColumn14"
+        Me.GridColumn14.OptionsColumn.AllowGroup = DevExpress.Utils.DefaultBoolean.[Default]
+        Me.GridColumn14.OptionsColumn.AllowMerge = DevExpress.Utils.DefaultBoolean.[Default]
+        Me.GridColumn14.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[Default]
+        Me.GridColumn14.OptionsFilter.AutoFilterCondition = DevExpress.XtraGrid.Columns.AutoFilterCondition.Default
+        Me.GridColumn14.OptionsFilter.FilterPopupMode = DevExpress.XtraGrid.Columns.FilterPopupMode.Default
+        Me.GridColumn14.OptionsFilter.ImmediateUpdatePopupDateFilterOnCheck = DevExpress.Utils.DefaultBoolean.[Default]
+        Me.GridColumn14.OptionsFilter.ImmediateUpdatePopupDateFilterOnDateChange = DevExpress.Utils.DefaultBoolean.[Default]
+        Me.GridColumn14.ShowButtonMode = DevExpress.XtraGrid.Views.Base.ShowButtonModeEnum.Default
+        Me.GridColumn14.SortMode = DevExpress.XtraGrid.ColumnSortMode.Default
+        Me.GridColumn14.UnboundType = DevExpress.Data.UnboundColumnType.Bound
+        Me.GridColumn15.AppearanceCell.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        Me.GridColumn15.AppearanceCell.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Default
+        Me.GridColumn15.AppearanceCell.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.Default
+        Me.GridColumn15.AppearanceCell.TextOptions.Trimming = DevExpress.Utils.Trimming.Default
+        Me.GridColumn15.AppearanceCell.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Default
+        Me.GridColumn15.AppearanceCell.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Default
+        Me.GridColumn15.AppearanceHeader.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        Me.GridColumn15.AppearanceHeader.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Default
+        Me.GridColumn15.AppearanceHeader.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.Default
+        Me.GridColumn15.AppearanceHeader.TextOptions.Trimming = DevExpress.Utils.Trimming.Default
+        Me.GridColumn15.AppearanceHeader.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Default
+        Me.GridColumn15.AppearanceHeader.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Default
+        Me.GridColumn15.Caption = "NUMERIC_PRECISION"
+        Me.GridColumn15.FieldName = "NUMERIC_PRECISION"
+        Me.GridColumn15.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.Value
+        Me.GridColumn15.Fixed = DevExpress.XtraGrid.Columns.FixedStyle.None
+        Me.GridColumn15.GroupInterval = DevExpress.XtraGrid.ColumnGroupInterval.Default
+        Me.GridColumn15.ImageAlignment = System.Drawing.StringAlignment.Near
+        Me.GridColumn15.Name = "GridColumn15"
+        Me.GridColumn15.OptionsColumn.AllowGroup = DevExpress.Utils.DefaultBoolean.[Default]
+        Me.GridColumn15.OptionsColumn.AllowMerge = DevExpress.Utils.DefaultBoolean.[Default]
+        Me.GridColumn15.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[Default]
+        Me.GridColumn15.OptionsFilter.AutoFilterCondition = DevExpress.XtraGrid.Columns.AutoFilterCondition.Default
+        Me.GridColumn15.OptionsFilter.FilterPopupMode = DevExpress.XtraGrid.Columns.FilterPopupMode.Default
+        Me.GridColumn15.OptionsFilter.ImmediateUpdatePopupDateFilterOnCheck = DevExpress.Utils.DefaultBoolean.[Default]
+        Me.GridColumn15.OptionsFilter.ImmediateUpdatePopupDateFilterOnDateChange = DevExpress.Utils.DefaultBoolean.[Default]
+        Me.GridColumn15.ShowButtonMode = DevExpress.XtraGrid.Views.Base.ShowButtonModeEnum.Default
+        Me.GridColumn15.SortMode = DevExpress.XtraGrid.ColumnSortMode.Default
+        Me.GridColumn15.UnboundType = DevExpress.Data.UnboundColumnType.Bound
+        Me.GridColumn16.AppearanceCell.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        Me.GridColumn16.AppearanceCell.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Default
+        Me.GridColumn16.AppearanceCell.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.Default
+        Me.GridColumn16.AppearanceCell.TextOptions.Trimming = DevExpress.Utils.Trimming.Default
+        Me.GridColumn16.AppearanceCell.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Default
+        Me.GridColumn16.AppearanceCell.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Default
+        Me.GridColumn16.AppearanceHeader.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        Me.GridColumn16.AppearanceHeader.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Default
+        Me.GridColumn16.AppearanceHeader.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.Default
+        Me.GridColumn16.AppearanceHeader.TextOptions.Trimming = DevExpress.Utils.Trimming.Default
+        Me.GridColumn16.AppearanceHeader.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Default
+        Me.GridColumn16.AppearanceHeader.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Default
+        Me.GridColumn16.Caption = "NUMERIC_SCALE"
+        Me.GridColumn16.FieldName = "NUMERIC_SCALE"
+        Me.GridColumn16.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.Value
+        Me.GridColumn16.Fixed = DevExpress.XtraGrid.Columns.FixedStyle.None
+        Me.GridColumn16.GroupInterval = DevExpress.XtraGrid.ColumnGroupInterval.Default
+        Me.GridColumn16.ImageAlignment = System.Drawing.StringAlignment.Near
+        Me.GridColumn16.Name = "GridColumn16"
+        Me.GridColumn16.OptionsColumn.AllowGroup = DevExpress.Utils.DefaultBoolean.[Default]
+        Me.GridColumn16.OptionsColumn.AllowMerge = DevExpress.Utils.DefaultBoolean.[Default]
+        Me.GridColumn16.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[Default]
+        Me.GridColumn16.OptionsFilter.AutoFilterCondition = DevExpress.XtraGrid.Columns.AutoFilterCondition.Default
+        Me.GridColumn16.OptionsFilter.FilterPopupMode = DevExpress.XtraGrid.Columns.FilterPopupMode.Default
+        Me.GridColumn16.OptionsFilter.ImmediateUpdatePopupDateFilterOnCheck = DevExpress.Utils.DefaultBoolean.[Default]
+        Me.GridColumn16.OptionsFilter.ImmediateUpdatePopupDateFilterOnDateChange = DevExpress.Utils.DefaultBoolean.[Default]
+        Me.GridColumn16.ShowButtonMode = DevExpress.XtraGrid.Views.Base.ShowButtonModeEnum.Default
+        Me.GridColumn16.SortMode = DevExpress.XtraGrid.ColumnSortMode.Default
+        Me.GridColumn16.UnboundType = DevExpress.Data.UnboundColumnType.Bound
+        '
+        'btnExportSalesPaymentSample
+        '
+        Me.btnExportSalesPaymentSample.AllowHtmlTextInToolTip = DevExpress.Utils.DefaultBoolean.[Default]
+        Me.btnExportSalesPaymentSample.Appearance.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        Me.btnExportSalesPaymentSample.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Default
+        Me.btnExportSalesPaymentSample.Appearance.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.Default
+        Me.btnExportSalesPaymentSample.Appearance.TextOptions.Trimming = DevExpress.Utils.Trimming.Default
+        Me.btnExportSalesPaymentSample.Appearance.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Default
+        Me.btnExportSalesPaymentSample.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Default
+        Me.btnExportSalesPaymentSample.ButtonStyle = DevExpress.XtraEditors.Controls.BorderStyles.Default
+        Me.btnExportSalesPaymentSample.DialogResult = System.Windows.Forms.DialogResult.None
+        Me.btnExportSalesPaymentSample.ImageLocation = DevExpress.XtraEditors.ImageLocation.Default
+        Me.btnExportSalesPaymentSample.Location = New System.Drawing.Point(546, 27)
+        Me.btnExportSalesPaymentSample.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Skin
+        Me.btnExportSalesPaymentSample.Name = "btnExportSalesPaymentSample"
+        Me.btnExportSalesPaymentSample.Size = New System.Drawing.Size(165, 23)
+        Me.btnExportSalesPaymentSample.TabIndex = 138
+        Me.btnExportSalesPaymentSample.Text = "Export Sample Sales"
+        Me.btnExportSalesPaymentSample.ToolTipIconType = DevExpress.Utils.ToolTipIconType.WindLogo
+        '
+        'LabelControl11
+        '
+        Me.LabelControl11.AllowHtmlTextInToolTip = DevExpress.Utils.DefaultBoolean.[Default]
+        Me.LabelControl11.Appearance.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        Me.LabelControl11.Appearance.ImageAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.LabelControl11.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Default
+        Me.LabelControl11.Appearance.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.Default
+        Me.LabelControl11.Appearance.TextOptions.Trimming = DevExpress.Utils.Trimming.Default
+        Me.LabelControl11.Appearance.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Default
+        Me.LabelControl11.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Default
+        Me.LabelControl11.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Default
+        Me.LabelControl11.ImageAlignToText = DevExpress.XtraEditors.ImageAlignToText.None
+        Me.LabelControl11.LineLocation = DevExpress.XtraEditors.LineLocation.Default
+        Me.LabelControl11.LineOrientation = DevExpress.XtraEditors.LabelLineOrientation.Default
+        Me.LabelControl11.Location = New System.Drawing.Point(250, 32)
+        Me.LabelControl11.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Skin
+        Me.LabelControl11.Name = "LabelControl11"
+        Me.LabelControl11.Size = New System.Drawing.Size(86, 13)
+        Me.LabelControl11.TabIndex = 136
+        Me.LabelControl11.Text = "Excel Sheet Name"
+        Me.LabelControl11.ToolTipIconType = DevExpress.Utils.ToolTipIconType.WindLogo
+        '
+        'LabelControl7
+        '
+        Me.LabelControl7.AllowHtmlTextInToolTip = DevExpress.Utils.DefaultBoolean.[Default]
+        Me.LabelControl7.Appearance.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        Me.LabelControl7.Appearance.ImageAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.LabelControl7.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Default
+        Me.LabelControl7.Appearance.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.Default
+        Me.LabelControl7.Appearance.TextOptions.Trimming = DevExpress.Utils.Trimming.Default
+        Me.LabelControl7.Appearance.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Default
+        Me.LabelControl7.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Default
+        Me.LabelControl7.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Default
+        Me.LabelControl7.ImageAlignToText = DevExpress.XtraEditors.ImageAlignToText.None
+        Me.LabelControl7.LineLocation = DevExpress.XtraEditors.LineLocation.Default
+        Me.LabelControl7.LineOrientation = DevExpress.XtraEditors.LabelLineOrientation.Default
+        Me.LabelControl7.Location = New System.Drawing.Point(17, 32)
+        Me.LabelControl7.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Skin
+        Me.LabelControl7.Name = "LabelControl7"
+        Me.LabelControl7.Size = New System.Drawing.Size(81, 13)
+        Me.LabelControl7.TabIndex = 136
+        Me.LabelControl7.Text = "Export File Name"
+        Me.LabelControl7.ToolTipIconType = DevExpress.Utils.ToolTipIconType.WindLogo
+        '
+        'txtSalesPaymentSheetName
+        '
+        Me.txtSalesPaymentSheetName.AllowHtmlTextInToolTip = DevExpress.Utils.DefaultBoolean.[Default]
+        Me.txtSalesPaymentSheetName.EditValue = ""
+        Me.txtSalesPaymentSheetName.Location = New System.Drawing.Point(342, 28)
+        Me.txtSalesPaymentSheetName.Name = "txtSalesPaymentSheetName"
+        Me.txtSalesPaymentSheetName.Properties.AccessibleRole = System.Windows.Forms.AccessibleRole.Default
+        Me.txtSalesPaymentSheetName.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[Default]
+        Me.txtSalesPaymentSheetName.Properties.Appearance.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        Me.txtSalesPaymentSheetName.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Default
+        Me.txtSalesPaymentSheetName.Properties.Appearance.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.Default
+        Me.txtSalesPaymentSheetName.Properties.Appearance.TextOptions.Trimming = DevExpress.Utils.Trimming.Default
+        Me.txtSalesPaymentSheetName.Properties.Appearance.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Default
+        Me.txtSalesPaymentSheetName.Properties.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Default
+        Me.txtSalesPaymentSheetName.Properties.AppearanceDisabled.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        Me.txtSalesPaymentSheetName.Properties.AppearanceDisabled.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Default
+        Me.txtSalesPaymentSheetName.Properties.AppearanceDisabled.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.Default
+        Me.txtSalesPaymentSheetName.Properties.AppearanceDisabled.TextOptions.Trimming = DevExpress.Utils.Trimming.Default
+        Me.txtSalesPaymentSheetName.Properties.AppearanceDisabled.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Default
+        Me.txtSalesPaymentSheetName.Properties.AppearanceDisabled.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Default
+        Me.txtSalesPaymentSheetName.Properties.AppearanceFocused.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        Me.txtSalesPaymentSheetName.Properties.AppearanceFocused.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Default
+        Me.txtSalesPaymentSheetName.Properties.AppearanceFocused.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.Default
+        Me.txtSalesPaymentSheetName.Properties.AppearanceFocused.TextOptions.Trimming = DevExpress.Utils.Trimming.Default
+        Me.txtSalesPaymentSheetName.Properties.AppearanceFocused.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Default
+        Me.txtSalesPaymentSheetName.Properties.AppearanceFocused.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Default
+        Me.txtSalesPaymentSheetName.Properties.AppearanceReadOnly.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        Me.txtSalesPaymentSheetName.Properties.AppearanceReadOnly.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Default
+        Me.txtSalesPaymentSheetName.Properties.AppearanceReadOnly.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.Default
+        Me.txtSalesPaymentSheetName.Properties.AppearanceReadOnly.TextOptions.Trimming = DevExpress.Utils.Trimming.Default
+        Me.txtSalesPaymentSheetName.Properties.AppearanceReadOnly.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Default
+        Me.txtSalesPaymentSheetName.Properties.AppearanceReadOnly.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Default
+        Me.txtSalesPaymentSheetName.Properties.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.Default
+        Me.txtSalesPaymentSheetName.Properties.CharacterCasing = System.Windows.Forms.CharacterCasing.Normal
+        Me.txtSalesPaymentSheetName.Properties.EditValueChangedFiringMode = DevExpress.XtraEditors.Controls.EditValueChangedFiringMode.Default
+        Me.txtSalesPaymentSheetName.Properties.ExportMode = DevExpress.XtraEditors.Repository.ExportMode.Default
+        Me.txtSalesPaymentSheetName.Properties.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Skin
+        Me.txtSalesPaymentSheetName.Properties.Mask.AutoComplete = DevExpress.XtraEditors.Mask.AutoCompleteType.Default
+        Me.txtSalesPaymentSheetName.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.None
+        Me.txtSalesPaymentSheetName.Size = New System.Drawing.Size(140, 20)
+        Me.txtSalesPaymentSheetName.TabIndex = 135
+        Me.txtSalesPaymentSheetName.ToolTipIconType = DevExpress.Utils.ToolTipIconType.WindLogo
+        '
+        'lblRemark3
+        '
+        Me.lblRemark3.AllowHtmlTextInToolTip = DevExpress.Utils.DefaultBoolean.[Default]
+        Me.lblRemark3.Appearance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold)
+        Me.lblRemark3.Appearance.ForeColor = System.Drawing.Color.Red
+        Me.lblRemark3.Appearance.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        Me.lblRemark3.Appearance.ImageAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lblRemark3.Appearance.Options.UseFont = True
+        Me.lblRemark3.Appearance.Options.UseForeColor = True
+        Me.lblRemark3.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Default
+        Me.lblRemark3.Appearance.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.Default
+        Me.lblRemark3.Appearance.TextOptions.Trimming = DevExpress.Utils.Trimming.Default
+        Me.lblRemark3.Appearance.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Default
+        Me.lblRemark3.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Default
+        Me.lblRemark3.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Default
+        Me.lblRemark3.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.lblRemark3.ImageAlignToText = DevExpress.XtraEditors.ImageAlignToText.None
+        Me.lblRemark3.LineLocation = DevExpress.XtraEditors.LineLocation.Default
+        Me.lblRemark3.LineOrientation = DevExpress.XtraEditors.LabelLineOrientation.Default
+        Me.lblRemark3.Location = New System.Drawing.Point(488, 32)
+        Me.lblRemark3.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Skin
+        Me.lblRemark3.Name = "lblRemark3"
+        Me.lblRemark3.Size = New System.Drawing.Size(52, 13)
+        Me.lblRemark3.TabIndex = 137
+        Me.lblRemark3.Text = "Remark*"
+        Me.lblRemark3.ToolTipController = Me.ToolTipController1
+        Me.lblRemark3.ToolTipIconType = DevExpress.Utils.ToolTipIconType.Hand
+        '
+        'txtExportSalesPaymentFile
+        '
+        Me.txtExportSalesPaymentFile.AllowHtmlTextInToolTip = DevExpress.Utils.DefaultBoolean.[Default]
+        Me.txtExportSalesPaymentFile.EditValue = "SalesPayment*.xlsx"
+        Me.txtExportSalesPaymentFile.Location = New System.Drawing.Point(104, 28)
+        Me.txtExportSalesPaymentFile.Name = "txtExportSalesPaymentFile"
+        Me.txtExportSalesPaymentFile.Properties.AccessibleRole = System.Windows.Forms.AccessibleRole.Default
+        Me.txtExportSalesPaymentFile.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[Default]
+        Me.txtExportSalesPaymentFile.Properties.Appearance.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.txtExportSalesPaymentFile.Properties.Appearance.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        Me.txtExportSalesPaymentFile.Properties.Appearance.Options.UseBackColor = True
+        Me.txtExportSalesPaymentFile.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Default
+        Me.txtExportSalesPaymentFile.Properties.Appearance.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.Default
+        Me.txtExportSalesPaymentFile.Properties.Appearance.TextOptions.Trimming = DevExpress.Utils.Trimming.Default
+        Me.txtExportSalesPaymentFile.Properties.Appearance.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Default
+        Me.txtExportSalesPaymentFile.Properties.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Default
+        Me.txtExportSalesPaymentFile.Properties.AppearanceDisabled.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        Me.txtExportSalesPaymentFile.Properties.AppearanceDisabled.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Default
+        Me.txtExportSalesPaymentFile.Properties.AppearanceDisabled.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.Default
+        Me.txtExportSalesPaymentFile.Properties.AppearanceDisabled.TextOptions.Trimming = DevExpress.Utils.Trimming.Default
+        Me.txtExportSalesPaymentFile.Properties.AppearanceDisabled.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Default
+        Me.txtExportSalesPaymentFile.Properties.AppearanceDisabled.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Default
+        Me.txtExportSalesPaymentFile.Properties.AppearanceFocused.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        Me.txtExportSalesPaymentFile.Properties.AppearanceFocused.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Default
+        Me.txtExportSalesPaymentFile.Properties.AppearanceFocused.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.Default
+        Me.txtExportSalesPaymentFile.Properties.AppearanceFocused.TextOptions.Trimming = DevExpress.Utils.Trimming.Default
+        Me.txtExportSalesPaymentFile.Properties.AppearanceFocused.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Default
+        Me.txtExportSalesPaymentFile.Properties.AppearanceFocused.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Default
+        Me.txtExportSalesPaymentFile.Properties.AppearanceReadOnly.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        Me.txtExportSalesPaymentFile.Properties.AppearanceReadOnly.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Default
+        Me.txtExportSalesPaymentFile.Properties.AppearanceReadOnly.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.Default
+        Me.txtExportSalesPaymentFile.Properties.AppearanceReadOnly.TextOptions.Trimming = DevExpress.Utils.Trimming.Default
+        Me.txtExportSalesPaymentFile.Properties.AppearanceReadOnly.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Default
+        Me.txtExportSalesPaymentFile.Properties.AppearanceReadOnly.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Default
+        Me.txtExportSalesPaymentFile.Properties.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.Default
+        Me.txtExportSalesPaymentFile.Properties.CharacterCasing = System.Windows.Forms.CharacterCasing.Normal
+        Me.txtExportSalesPaymentFile.Properties.EditValueChangedFiringMode = DevExpress.XtraEditors.Controls.EditValueChangedFiringMode.Default
+        Me.txtExportSalesPaymentFile.Properties.ExportMode = DevExpress.XtraEditors.Repository.ExportMode.Default
+        Me.txtExportSalesPaymentFile.Properties.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Skin
+        Me.txtExportSalesPaymentFile.Properties.Mask.AutoComplete = DevExpress.XtraEditors.Mask.AutoCompleteType.Default
+        Me.txtExportSalesPaymentFile.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.None
+        Me.txtExportSalesPaymentFile.Size = New System.Drawing.Size(140, 20)
+        Me.txtExportSalesPaymentFile.TabIndex = 135
+        Me.txtExportSalesPaymentFile.ToolTipIconType = DevExpress.Utils.ToolTipIconType.WindLogo
+        '
+        'txtExportSalesMasterFile
+        '
+        Me.txtExportSalesMasterFile.AllowHtmlTextInToolTip = DevExpress.Utils.DefaultBoolean.[Default]
+        Me.txtExportSalesMasterFile.EditValue = "SalesMaster*.xlsx"
+        Me.txtExportSalesMasterFile.Location = New System.Drawing.Point(104, 28)
+        Me.txtExportSalesMasterFile.Name = "txtExportSalesMasterFile"
+        Me.txtExportSalesMasterFile.Properties.AccessibleRole = System.Windows.Forms.AccessibleRole.Default
+        Me.txtExportSalesMasterFile.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[Default]
+        Me.txtExportSalesMasterFile.Properties.Appearance.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.txtExportSalesMasterFile.Properties.Appearance.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        Me.txtExportSalesMasterFile.Properties.Appearance.Options.UseBackColor = True
+        Me.txtExportSalesMasterFile.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Default
+        Me.txtExportSalesMasterFile.Properties.Appearance.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.Default
+        Me.txtExportSalesMasterFile.Properties.Appearance.TextOptions.Trimming = DevExpress.Utils.Trimming.Default
+        Me.txtExportSalesMasterFile.Properties.Appearance.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Default
+        Me.txtExportSalesMasterFile.Properties.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Default
+        Me.txtExportSalesMasterFile.Properties.AppearanceDisabled.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        Me.txtExportSalesMasterFile.Properties.AppearanceDisabled.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Default
+        Me.txtExportSalesMasterFile.Properties.AppearanceDisabled.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.Default
+        Me.txtExportSalesMasterFile.Properties.AppearanceDisabled.TextOptions.Trimming = DevExpress.Utils.Trimming.Default
+        Me.txtExportSalesMasterFile.Properties.AppearanceDisabled.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Default
+        Me.txtExportSalesMasterFile.Properties.AppearanceDisabled.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Default
+        Me.txtExportSalesMasterFile.Properties.AppearanceFocused.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        Me.txtExportSalesMasterFile.Properties.AppearanceFocused.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Default
+        Me.txtExportSalesMasterFile.Properties.AppearanceFocused.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.Default
+        Me.txtExportSalesMasterFile.Properties.AppearanceFocused.TextOptions.Trimming = DevExpress.Utils.Trimming.Default
+        Me.txtExportSalesMasterFile.Properties.AppearanceFocused.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Default
+        Me.txtExportSalesMasterFile.Properties.AppearanceFocused.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Default
+        Me.txtExportSalesMasterFile.Properties.AppearanceReadOnly.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        Me.txtExportSalesMasterFile.Properties.AppearanceReadOnly.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Default
+        Me.txtExportSalesMasterFile.Properties.AppearanceReadOnly.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.Default
+        Me.txtExportSalesMasterFile.Properties.AppearanceReadOnly.TextOptions.Trimming = DevExpress.Utils.Trimming.Default
+        Me.txtExportSalesMasterFile.Properties.AppearanceReadOnly.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Default
+        Me.txtExportSalesMasterFile.Properties.AppearanceReadOnly.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Default
+        Me.txtExportSalesMasterFile.Properties.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.Default
+        Me.txtExportSalesMasterFile.Properties.CharacterCasing = System.Windows.Forms.CharacterCasing.Normal
+        Me.txtExportSalesMasterFile.Properties.EditValueChangedFiringMode = DevExpress.XtraEditors.Controls.EditValueChangedFiringMode.Default
+        Me.txtExportSalesMasterFile.Properties.ExportMode = DevExpress.XtraEditors.Repository.ExportMode.Default
+        Me.txtExportSalesMasterFile.Properties.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Skin
+        Me.txtExportSalesMasterFile.Properties.Mask.AutoComplete = DevExpress.XtraEditors.Mask.AutoCompleteType.Default
+        Me.txtExportSalesMasterFile.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.None
+        Me.txtExportSalesMasterFile.Size = New System.Drawing.Size(140, 20)
+        Me.txtExportSalesMasterFile.TabIndex = 135
+        Me.txtExportSalesMasterFile.ToolTipIconType = DevExpress.Utils.ToolTipIconType.WindLogo
+        '
+        'btnSave
+        '
+        Me.btnSave.AllowHtmlTextInToolTip = DevExpress.Utils.DefaultBoolean.[Default]
+        Me.btnSave.Appearance.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        Me.btnSave.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Default
+        Me.btnSave.Appearance.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.Default
+        Me.btnSave.Appearance.TextOptions.Trimming = DevExpress.Utils.Trimming.Default
+        Me.btnSave.Appearance.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Default
+        Me.btnSave.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Default
+        Me.btnSave.ButtonStyle = DevExpress.XtraEditors.Controls.BorderStyles.Default
+        Me.btnSave.DialogResult = System.Windows.Forms.DialogResult.None
+        Me.btnSave.Image = CType(resources.GetObject("btnSave.Image"), System.Drawing.Image)
+        Me.btnSave.ImageLocation = DevExpress.XtraEditors.ImageLocation.Default
+        Me.btnSave.Location = New System.Drawing.Point(537, 60)
+        Me.btnSave.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Skin
+        Me.btnSave.Name = "btnSave"
+        Me.btnSave.Size = New System.Drawing.Size(121, 42)
+        Me.btnSave.TabIndex = 134
+        Me.btnSave.Text = "Save Setting"
+        Me.btnSave.ToolTip = "Save your current page setting."
+        Me.btnSave.ToolTipIconType = DevExpress.Utils.ToolTipIconType.Hand
+        Me.btnSave.ToolTipTitle = "Save Setting"
+        '
+        'btnClose
+        '
+        Me.btnClose.AllowHtmlTextInToolTip = DevExpress.Utils.DefaultBoolean.[Default]
+        Me.btnClose.Appearance.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        Me.btnClose.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Default
+        Me.btnClose.Appearance.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.Default
+        Me.btnClose.Appearance.TextOptions.Trimming = DevExpress.Utils.Trimming.Default
+        Me.btnClose.Appearance.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Default
+        Me.btnClose.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Default
+        Me.btnClose.ButtonStyle = DevExpress.XtraEditors.Controls.BorderStyles.Default
+        Me.btnClose.DialogResult = System.Windows.Forms.DialogResult.None
+        Me.btnClose.Image = My.Resources.Resources.Close
+        Me.btnClose.ImageLocation = DevExpress.XtraEditors.ImageLocation.Default
+        Me.btnClose.Location = New System.Drawing.Point(665, 60)
+        Me.btnClose.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Skin
+        Me.btnClose.Name = "btnClose"
+        Me.btnClose.Size = New System.Drawing.Size(121, 42)
+        Me.btnClose.TabIndex = 133
+        Me.btnClose.Text = "Close"
+        Me.btnClose.ToolTipIconType = DevExpress.Utils.ToolTipIconType.WindLogo
+        '
+        'chkIsSalesDetail
+        '
+        Me.chkIsSalesDetail.AllowHtmlTextInToolTip = DevExpress.Utils.DefaultBoolean.[Default]
+        Me.chkIsSalesDetail.EditValue = "N"
+        Me.chkIsSalesDetail.Location = New System.Drawing.Point(55, 356)
+        Me.chkIsSalesDetail.Name = "chkIsSalesDetail"
+        Me.chkIsSalesDetail.Properties.AccessibleRole = System.Windows.Forms.AccessibleRole.Default
+        Me.chkIsSalesDetail.Properties.Appearance.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        Me.chkIsSalesDetail.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Default
+        Me.chkIsSalesDetail.Properties.Appearance.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.Default
+        Me.chkIsSalesDetail.Properties.Appearance.TextOptions.Trimming = DevExpress.Utils.Trimming.Default
+        Me.chkIsSalesDetail.Properties.Appearance.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Default
+        Me.chkIsSalesDetail.Properties.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Default
+        Me.chkIsSalesDetail.Properties.AppearanceDisabled.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        Me.chkIsSalesDetail.Properties.AppearanceDisabled.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Default
+        Me.chkIsSalesDetail.Properties.AppearanceDisabled.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.Default
+        Me.chkIsSalesDetail.Properties.AppearanceDisabled.TextOptions.Trimming = DevExpress.Utils.Trimming.Default
+        Me.chkIsSalesDetail.Properties.AppearanceDisabled.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Default
+        Me.chkIsSalesDetail.Properties.AppearanceDisabled.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Default
+        Me.chkIsSalesDetail.Properties.AppearanceFocused.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        Me.chkIsSalesDetail.Properties.AppearanceFocused.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Default
+        Me.chkIsSalesDetail.Properties.AppearanceFocused.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.Default
+        Me.chkIsSalesDetail.Properties.AppearanceFocused.TextOptions.Trimming = DevExpress.Utils.Trimming.Default
+    End Sub
+End Class
