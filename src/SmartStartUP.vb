@@ -2,58 +2,9 @@ Imports System.Drawing.Text
 Imports System.Drawing.Drawing2D
 Imports RemObjects.DataAbstract
 
-Partial Public Class SmartStartUP
+Partial Public Class int00000
     Inherits DevExpress.XtraBars.Ribbon.RibbonForm
 
-    Friend WithEvents RibbonControl As DevExpress.XtraBars.Ribbon.RibbonControl
-    Friend WithEvents RibbonPage1 As DevExpress.XtraBars.Ribbon.RibbonPage
-    Friend WithEvents rpgFile As DevExpress.XtraBars.Ribbon.RibbonPageGroup
-    Friend WithEvents RibbonStatusBar As DevExpress.XtraBars.Ribbon.RibbonStatusBar
-    Friend WithEvents biClose As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents RibbonPage2 As DevExpress.XtraBars.Ribbon.RibbonPage
-    Friend WithEvents biDownloadUpload As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents rpgPerforme As DevExpress.XtraBars.Ribbon.RibbonPageGroup
-    Friend WithEvents biSetupConnectivity As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents RibbonPageGroup1 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
-    Friend WithEvents remoteDataAdapter As RemObjects.DataAbstract.RemoteDataAdapter
-    Friend WithEvents remoteService As RemObjects.SDK.RemoteService
-    Friend WithEvents clientChannel As RemObjects.SDK.IpHttpClientChannel
-    Friend WithEvents message As RemObjects.SDK.BinMessage
-    Friend WithEvents binDataStreamer As RemObjects.DataAbstract.Bin2DataStreamer
-    Friend WithEvents RepositoryItemTextEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
-    Friend WithEvents gcConnectionDashBoard As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents pnlConnectionAction As DevExpress.XtraEditors.PanelControl
-    Friend WithEvents lblConnectStatus As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents mdiManager As DevExpress.XtraTabbedMdi.XtraTabbedMdiManager
-    Friend WithEvents LabelControl4 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents txtFileIntegrationProfileID As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents mnuSystemTray As System.Windows.Forms.ContextMenuStrip
-    Friend WithEvents MinimizeToTrayToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ShowToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents CloseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents nfiMain As System.Windows.Forms.NotifyIcon
-    Friend WithEvents StyleController1 As DevExpress.XtraEditors.StyleController
-    Friend WithEvents DefaultBarAndDockingController1 As DevExpress.XtraBars.DefaultBarAndDockingController
-    Friend WithEvents biCheckUpdates As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents rpgHelp As DevExpress.XtraBars.Ribbon.RibbonPageGroup
-    Friend WithEvents chkMinimize As DevExpress.XtraBars.BarEditItem
-    Friend WithEvents RepositoryItemCheckEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit
-    Friend WithEvents RepositoryItemCheckEdit2 As DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit
-    Friend WithEvents lblConnectDatabase As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents lblDBName As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents txtICenterDatabase As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents txtTest01_iCenterConnection As DevExpress.XtraEditors.RadioGroup
-    Friend WithEvents lblDBConnectionStatus As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents biCheckLicenseInformation As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents RibbonPageGroup2 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
-    Friend WithEvents txtLicense As DevExpress.XtraBars.BarEditItem
-    Friend WithEvents txtLicenseType As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
-    Friend WithEvents RibbonPageGroup3 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
-    Friend WithEvents biActivateLicense As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents biDeactivateLicense As DevExpress.XtraBars.BarButtonItem
-
-    Private WithEvents timerAutoLogin As System.Windows.Forms.Timer
 
     Public Property IntegrationType_SmartSQL() As String
         Get

@@ -13,6 +13,7 @@ Namespace My
 
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
         Protected Overrides Sub OnCreateMainForm()
+            int00000.Main()
             Me.MainForm = My.Forms.int00000
         End Sub
     End Class
