@@ -54,7 +54,12 @@ Public Class SmartSQLClient
     Private Sub New(ByVal strConnectionString As String)
         FSmartSQLClientTransaction = Nothing
         SmartSQLClientConnectionString = strConnectionString
-        SmartSQLClientConnection = New SqlClient.SqlConnection(SmartSQLClientConnectionString)
+        Try
+            SmartSQLClientConnection = New SqlClient.SqlConnection(SmartSQLClientConnectionString)
+        Catch ex As Exception
+            ' A connection string the client refuses (Mono's refuses "Asynchronous Processing")
+            ' leaves no connection, so the test below and every command fail.
+        End Try
         ' The instance is kept even if the open fails, because TestConnection swallows the error
         ' and its result is ignored.
         TestConnection()

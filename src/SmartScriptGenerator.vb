@@ -1142,7 +1142,7 @@ Public Class SmartScriptGenerator
         ' NOT EXISTS keeps one confirmation per document, even if the snapshot is confirmed more
         ' than once.
         strSQL.AppendLine("WHERE AcObjectID=@AcObjectID#s AND NOT EXISTS (SELECT 1 FROM AcCsmExportConfirm x WHERE a.AcDataID=x.DocumentNo)")
-        strSQL.AppendLine("DELETE t From AcProcessTemp t WHERE AcObjectID=@AcObjectID#s AND EXISTS (SELECT 1 FROM AcCsmConfirm c WHERE t.AcDataID=c.DocumentNo)")
+        strSQL.AppendLine("DELETE t From AcProcessTemp t WHERE AcObjectID=@AcObjectID#s AND EXISTS (SELECT 1 FROM AcCsmExportConfirm c WHERE t.AcDataID=c.DocumentNo)")
         Return strSQL.ToString()
     End Function
 #End Region

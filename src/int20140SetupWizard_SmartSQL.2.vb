@@ -299,7 +299,7 @@ Partial Public Class int20140SetupWizard_SmartSQL
 
                 cboInstanceName.Properties.Items.AddRange(sources)
             Finally
-                cboInstanceName.EditValue = SmartClientEmbeddedDB.Instance.POSDatabaseInstance
+                cboInstanceName.EditValue = SmartClientEmbeddedDB.Instance.DatabaseInstance_SmartSQL
             End Try
         End If
 

@@ -66,7 +66,7 @@ Partial Public Class int20140SetupWizard_SmartSQL
                 ' Runs on success and on failure, so the combo falls back to the stored database
                 ' name. There is no Catch, so a connection error still reaches the caller after
                 ' this reset.
-                cboDatabaseName.EditValue = SmartClientEmbeddedDB.Instance.POSDatabaseName
+                cboDatabaseName.EditValue = SmartClientEmbeddedDB.Instance.DatabaseName_SmartSQL
 
             End Try
         End If
