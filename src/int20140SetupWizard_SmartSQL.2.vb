@@ -100,7 +100,7 @@ Partial Public Class int20140SetupWizard_SmartSQL
         Finally
             ' Releasing the COM reference and collecting lets the Excel process started just for
             ' the version check close, instead of lingering after the page loads.
-            Marshal.ReleaseComObject(xp)
+            If Marshal.IsComObject(xp) Then Marshal.ReleaseComObject(xp)
             xp = Nothing
             GC.Collect()
         End Try

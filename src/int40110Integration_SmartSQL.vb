@@ -25,13 +25,13 @@ Public Class int40110Integration_SmartSQL
     End Sub
 
     ''' <summary>
-    ''' The profile ID is the integration type (int00000 sets IntegrationType_SmartSQL from it).
+    ''' int00000 sets IntegrationType_SmartSQL from the profile ID when it names a SmartSQL type.
     ''' The Error Log button is updated at the end in every case except an unknown type.
     ''' </summary>
     Public Sub StartProcess()
         Call Reset_Label_ProgressBar()
         With SmartClientEmbeddedDB.Instance
-            Select Case UCase(FAcFileIntegrateMID)
+            Select Case int00000.IntegrationType_SmartSQL
                 Case int00000.Import_Stock_SmartSQL
                     If ValidateIntegrationSetting(.IntegrateStockItem_SmartSQL, .ImportStockItemPath_SmartSQL, .FileNameStockItem_SmartSQL, .StockItemFolder_SmartSQL) Then
                         ImportStockFiles(False, .ImportStockItemPath_SmartSQL, .FileNameStockItem_SmartSQL, .StockItemFolder_SmartSQL)

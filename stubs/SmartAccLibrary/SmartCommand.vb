@@ -7,7 +7,8 @@ Imports SmartAccLibrary.SmartIMS
 
 Namespace SmartAccLibrary.SmartAcc.Controller
     Public Class SmartCommand
-        Private Shared ReadOnly TokenPattern As New Regex("@(?<name>\w+)#(?<type>[stdn])\b", RegexOptions.IgnoreCase)
+        ' String literals and comments are matched too, so that tokens inside them stay text.
+        Private Shared ReadOnly TokenPattern As New Regex("'(?:[^']|'')*'|--[^\r\n]*|/\*.*?\*/|@(?<name>\w+)#(?<type>[stdn])\b", RegexOptions.IgnoreCase Or RegexOptions.Singleline)
         Private Shared ReadOnly ExecPattern As New Regex("^\s*exec(ute)?\s+((\[dbo\]|dbo)\s*\.\s*)?\[?(?<name>\w+)\]?(?<args>.*)$", RegexOptions.IgnoreCase Or RegexOptions.Singleline)
 
         Private ReadOnly FParameters As New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase)
@@ -73,7 +74,7 @@ Namespace SmartAccLibrary.SmartAcc.Controller
             Return TokenPattern.Replace(If(sql, String.Empty),
                 Function(m As Match)
                     Dim value As Object = Nothing
-                    If Not FParameters.TryGetValue(m.Groups("name").Value, value) Then Return m.Value
+                    If Not m.Groups("name").Success OrElse Not FParameters.TryGetValue(m.Groups("name").Value, value) Then Return m.Value
                     Return ToLiteral(value, Char.ToLower(m.Groups("type").Value(0)))
                 End Function)
         End Function
@@ -98,6 +99,7 @@ Namespace SmartAccLibrary.SmartAcc.Controller
                 Using cmd As New MySqlCommand() With {.Connection = conn}
                     cmd.CommandText = TokenPattern.Replace(text,
                         Function(m As Match)
+                            If Not m.Groups("name").Success Then Return m.Value
                             Dim name As String = m.Groups("name").Value
                             Dim value As Object = Nothing
                             If Not FParameters.TryGetValue(name, value) Then Throw New InvalidOperationException("Parameter @" & name & " has no value.")

@@ -88,17 +88,16 @@ Namespace DevExpress.XtraEditors
             FProperties.Appearance.ApplyTo(If(FEditor, Me))
         End Sub
 
-        ' A settings value was replaced (e.g. ValueChecked): an editor holding the old one takes the new one.
+        ' A settings value was replaced (e.g. ValueChecked): an editor holding the old one takes the new one,
+        ' and the value is shown again against the new settings.
         Friend Sub ReplaceValue(oldValue As Object, newValue As Object)
-            If Object.Equals(FEditValue, oldValue) Then
-                FEditValue = newValue
-                FUpdating = True
-                Try
-                    ShowEditValue()
-                Finally
-                    FUpdating = False
-                End Try
-            End If
+            If Object.Equals(FEditValue, oldValue) Then FEditValue = newValue
+            FUpdating = True
+            Try
+                ShowEditValue()
+            Finally
+                FUpdating = False
+            End Try
         End Sub
 
         Protected Shared Function IsNull(value As Object) As Boolean
