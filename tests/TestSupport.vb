@@ -1,3 +1,4 @@
+Imports System.Linq
 Imports System.Reflection
 
 ''' <summary>Shared helpers of the tests: the program's folder, its settings file, its log, private members.</summary>
@@ -24,8 +25,11 @@ Public Module TestSupport
         Return If(File.Exists(f), File.ReadAllText(f), "")
     End Function
 
+    ''' <summary>A field by name; a WithEvents field is kept by VB under "_" and its name.</summary>
     Public Function GetField(ByVal target As Object, ByVal name As String) As Object
-        Return target.GetType().GetField(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(target)
+        Const All = BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public
+        Dim f = If(target.GetType().GetField(name, All), target.GetType().GetField("_" & name, All))
+        Return f.GetValue(target)
     End Function
 
     Public Sub SetField(ByVal target As Object, ByVal name As String, ByVal value As Object)
@@ -37,3 +41,47 @@ Public Module TestSupport
     End Function
 
 End Module
+
+''' <summary>
+''' While it lives, answers the message boxes and input boxes that the program opens on this thread, and keeps
+''' their texts. Message boxes get Answer; an input box gets Input typed in and OK.
+''' </summary>
+Public Class DialogWatcher
+    Implements IDisposable
+
+    Private WithEvents FTimer As New Timer With {.Interval = 150}
+    Public ReadOnly Texts As New List(Of String)
+    Public Property Answer As DialogResult = DialogResult.Yes
+    Public Property Input As String = ""
+
+    Public Sub New()
+        FTimer.Start()
+    End Sub
+
+    Public ReadOnly Property AllText As String
+        Get
+            Return String.Join(vbLf, Texts)
+        End Get
+    End Property
+
+    Private Sub FTimer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles FTimer.Tick
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If Not f.Modal Then Continue For
+            Dim box = f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
+            Dim edit = f.Controls.OfType(Of TextBox)().FirstOrDefault()
+            If box IsNot Nothing Then
+                Texts.Add(f.Text & ": " & CStr(box.GetValue(f)))
+                f.DialogResult = Answer
+            ElseIf edit IsNot Nothing AndAlso f.GetType() Is GetType(Form) Then
+                Texts.Add(f.Text & ": " & String.Join(" ", f.Controls.OfType(Of Label)().Select(Function(l) l.Text)))
+                edit.Text = Input
+                f.Controls.OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick()
+            End If
+        Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        FTimer.Dispose()
+    End Sub
+
+End Class

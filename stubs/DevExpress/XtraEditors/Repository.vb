@@ -61,6 +61,7 @@ Namespace DevExpress.XtraEditors.Repository
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
         Public Sub EndInit() Implements ISupportInitialize.EndInit
+            OnPropertiesChanged()
         End Sub
     End Class
 
