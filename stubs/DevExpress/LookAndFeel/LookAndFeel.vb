@@ -13,8 +13,6 @@ Namespace DevExpress.LookAndFeel
     Public Class UserLookAndFeel
         Public Property Style As LookAndFeelStyle = LookAndFeelStyle.Skin
         Public Property SkinName As String = ""
-        Public Property UseDefaultLookAndFeel As Boolean = True
-        Public Property UseWindowsXPTheme As Boolean
     End Class
 
     Public NotInheritable Class LookAndFeelHelper

@@ -122,11 +122,8 @@ Namespace DevExpress.Utils
 
     Public Class AppearanceOptions
         Public Property UseBackColor As Boolean
-        Public Property UseBorderColor As Boolean
         Public Property UseFont As Boolean
         Public Property UseForeColor As Boolean
-        Public Property UseImage As Boolean
-        Public Property UseTextOptions As Boolean
     End Class
 
     ' Colours and font are applied by the control that owns the appearance (through Changed); the rest is cosmetic.
@@ -139,9 +136,6 @@ Namespace DevExpress.Utils
         Public ReadOnly Property Options As New AppearanceOptions
         Public ReadOnly Property TextOptions As New TextOptions
         Public Property GradientMode As LinearGradientMode
-        Public Property BackColor2 As Color
-        Public Property BorderColor As Color
-        Public Property Image As Image
         Public Property ImageAlign As ContentAlignment
 
         Public Property ForeColor As Color
@@ -186,14 +180,7 @@ Namespace DevExpress.Utils
 
     Public Class KeyShortcut
         Public Sub New(key As Keys)
-            Me.Key = key
         End Sub
-        Public ReadOnly Property Key As Keys
-    End Class
-
-    Public Class FormatInfo
-        Public Property FormatType As FormatType
-        Public Property FormatString As String = ""
     End Class
 
     Partial Public Class SuperToolTip

@@ -25,16 +25,11 @@ Namespace DevExpress.XtraEditors
         Public Property ImageAlignToText As ImageAlignToText
         Public Property LineLocation As LineLocation
         Public Property LineOrientation As LabelLineOrientation
-        Public Property LineVisible As Boolean
         Public ReadOnly Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel
         Public Property AllowHtmlTextInToolTip As DefaultBoolean
-        Public Property AllowHtmlString As Boolean
         Public Property ToolTip As String = ""
-        Public Property ToolTipTitle As String = ""
         Public Property ToolTipIconType As ToolTipIconType
         Public Property ToolTipController As ToolTipController
-        Public Property SuperTip As SuperToolTip
-        Public Property StyleController As IStyleController
     End Class
 
     Partial Public Class SimpleButton
@@ -52,15 +47,11 @@ Namespace DevExpress.XtraEditors
 
         Public Property ButtonStyle As BorderStyles = BorderStyles.Default
         Public Property ImageLocation As ImageLocation
-        Public Property ImageIndex As Integer = -1
         Public ReadOnly Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel
         Public Property AllowHtmlTextInToolTip As DefaultBoolean
         Public Property ToolTip As String = ""
         Public Property ToolTipTitle As String = ""
         Public Property ToolTipIconType As ToolTipIconType
-        Public Property ToolTipController As ToolTipController
-        Public Property SuperTip As SuperToolTip
-        Public Property StyleController As IStyleController
     End Class
 
     Partial Public Class GroupControl
@@ -75,13 +66,7 @@ Namespace DevExpress.XtraEditors
         Public Property CaptionImageLocation As GroupElementLocation
         Public Property CaptionLocation As Locations
         Public Property ContentImageAlignment As ContentAlignment
-        Public Property ContentImage As Image
-        Public Property CaptionImage As Image
-        Public Property ShowCaption As Boolean = True
         Public ReadOnly Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel
-        Public Property AllowHtmlTextInToolTip As DefaultBoolean
-        Public Property ToolTip As String = ""
-        Public Property ToolTipIconType As ToolTipIconType
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
         Public Sub EndInit() Implements ISupportInitialize.EndInit
@@ -97,7 +82,6 @@ Namespace DevExpress.XtraEditors
         End Sub
         Public ReadOnly Property Appearance As New AppearanceObject
         Public Property ContentImageAlignment As ContentAlignment
-        Public Property ContentImage As Image
         Public ReadOnly Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
@@ -111,13 +95,6 @@ Namespace DevExpress.XtraEditors
         Public Sub New()
             AddHandler Appearance.Changed, Sub(s, e) Appearance.ApplyTo(Me)
         End Sub
-        Public ReadOnly Property Appearance As New AppearanceObject
-        Public ReadOnly Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel
-        Public Property AllowFormSkin As Boolean = True
-    End Class
-
-    Partial Public Class XtraUserControl
-        Inherits UserControl
         Public ReadOnly Property Appearance As New AppearanceObject
         Public ReadOnly Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel
     End Class

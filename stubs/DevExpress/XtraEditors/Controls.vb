@@ -43,37 +43,17 @@ Namespace DevExpress.XtraEditors.Controls
         Public Sub New(kind As ButtonPredefines, caption As String, width As Integer, enabled As Boolean, visible As Boolean, isLeft As Boolean,
                        imageLocation As ImageLocation, image As Image, shortcut As KeyShortcut, appearance As AppearanceObject,
                        toolTip As String, tag As Object, superTip As SuperToolTip, enableImageTransparency As Boolean)
-            Me.Kind = kind : Me.Caption = caption : Me.Width = width : Me.Enabled = enabled : Me.Visible = visible
-            Me.IsLeft = isLeft : Me.ImageLocation = imageLocation : Me.Image = image : Me.Shortcut = shortcut
-            Me.ToolTip = toolTip : Me.Tag = tag : Me.SuperTip = superTip
+            Me.Kind = kind : Me.Caption = caption : Me.Enabled = enabled : Me.Visible = visible : Me.Image = image
         End Sub
         Public Property Kind As ButtonPredefines
         Public Property Caption As String = ""
-        Public Property Width As Integer = -1
         Public Property Enabled As Boolean = True
         Public Property Visible As Boolean = True
-        Public Property IsLeft As Boolean
-        Public Property ImageLocation As ImageLocation
         Public Property Image As Image
-        Public Property Shortcut As KeyShortcut
-        Public ReadOnly Property Appearance As New SerializableAppearanceObject
-        Public Property ToolTip As String = ""
-        Public Property Tag As Object
-        Public Property SuperTip As SuperToolTip
-        Public ReadOnly Property Index As Integer
-            Get
-                Return If(Collection Is Nothing, -1, Collection.IndexOf(Me))
-            End Get
-        End Property
-        Friend Collection As EditorButtonCollection
     End Class
 
     Public Class EditorButtonCollection
         Inherits EditorItemCollection(Of EditorButton)
-        Protected Overrides Sub InsertItem(index As Integer, item As EditorButton)
-            item.Collection = Me
-            MyBase.InsertItem(index, item)
-        End Sub
     End Class
 
     Public Class ButtonPressedEventArgs
@@ -125,10 +105,6 @@ Namespace DevExpress.XtraEditors.Controls
             Next
             OnChanged()
         End Sub
-        Public Sub BeginUpdate()
-        End Sub
-        Public Sub EndUpdate()
-        End Sub
     End Class
 
     Partial Public Class LookUpColumnInfo
@@ -170,7 +146,6 @@ Namespace DevExpress.XtraEditors.Controls
         Private FEnabled As Boolean = True
         Friend Owner As CheckedListBoxItemCollection
         Public Property Value As Object
-        Public Property Description As String
         Public Property CheckState As CheckState
             Get
                 Return FCheckState
@@ -190,7 +165,6 @@ Namespace DevExpress.XtraEditors.Controls
             End Set
         End Property
         Public Overrides Function ToString() As String
-            If Not String.IsNullOrEmpty(Description) Then Return Description
             Return If(Value Is Nothing, "", Value.ToString())
         End Function
     End Class

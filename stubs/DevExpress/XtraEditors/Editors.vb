@@ -124,12 +124,7 @@ Namespace DevExpress.XtraEditors
         Public Property ToolTip As String = ""
         Public Property ToolTipTitle As String = ""
         Public Property ToolTipIconType As ToolTipIconType
-        Public Property ToolTipController As ToolTipController
-        Public Property SuperTip As SuperToolTip
         Public Property MenuManager As Object
-        Public Property EnterMoveNextControl As Boolean
-        Public Property ErrorText As String = ""
-        Public Property IsModified As Boolean
         Public ReadOnly Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
@@ -175,11 +170,6 @@ Namespace DevExpress.XtraEditors
             box.CharacterCasing = Properties.CharacterCasing
             box.MaxLength = If(Properties.MaxLength > 0, Properties.MaxLength, 32767)
             box.ReadOnly = Properties.ReadOnly
-        End Sub
-
-        Public Sub SelectAll()
-            Dim box As TextBoxBase = TryCast(FEditor, TextBoxBase)
-            If box IsNot Nothing Then box.SelectAll()
         End Sub
     End Class
 
@@ -282,7 +272,6 @@ Namespace DevExpress.XtraEditors
     Partial Public Class HyperLinkEdit
         Inherits ButtonEdit
 
-        Public Event OpenLink As EventHandler
         Protected Overrides Function CreateRepositoryItem() As RepositoryItem
             Return New RepositoryItemHyperLinkEdit
         End Function
@@ -304,14 +293,6 @@ Namespace DevExpress.XtraEditors
                 Return False
             End Get
         End Property
-        Public Sub ShowPopup()
-            Dim cbo As ComboBox = TryCast(FEditor, ComboBox)
-            If cbo IsNot Nothing Then cbo.DroppedDown = True
-        End Sub
-        Public Sub ClosePopup()
-            Dim cbo As ComboBox = TryCast(FEditor, ComboBox)
-            If cbo IsNot Nothing Then cbo.DroppedDown = False
-        End Sub
     End Class
 
     ' Combo box on a ComboBox: Properties.Items are its list; EditValue is the text or the chosen item.
@@ -319,7 +300,6 @@ Namespace DevExpress.XtraEditors
         Inherits PopupBaseEdit
 
         Public Event SelectedIndexChanged As EventHandler
-        Public Event SelectedValueChanged As EventHandler
 
         Protected Overrides Function CreateRepositoryItem() As RepositoryItem
             Return New RepositoryItemComboBox
@@ -345,7 +325,6 @@ Namespace DevExpress.XtraEditors
             If FUpdating Then Return
             If Combo.SelectedIndex >= 0 Then EditorValueChanged(Properties.Items(Combo.SelectedIndex))
             RaiseEvent SelectedIndexChanged(Me, e)
-            RaiseEvent SelectedValueChanged(Me, e)
         End Sub
         Protected Overrides Sub EditorTextChanged(sender As Object, e As EventArgs)
             If Combo.SelectedIndex < 0 OrElse Combo.Text <> Convert.ToString(Properties.Items(Combo.SelectedIndex)) Then EditorValueChanged(Combo.Text)
@@ -371,14 +350,6 @@ Namespace DevExpress.XtraEditors
             End Get
             Set(value As Integer)
                 EditValue = If(value >= 0 AndAlso value < Properties.Items.Count, Properties.Items(value), Nothing)
-            End Set
-        End Property
-        Public Property SelectedItem As Object
-            Get
-                Return If(Combo.SelectedIndex >= 0, Properties.Items(Combo.SelectedIndex), Nothing)
-            End Get
-            Set(value As Object)
-                EditValue = value
             End Set
         End Property
 
@@ -524,25 +495,31 @@ Namespace DevExpress.XtraEditors
 
         Private Sub EditorDateChanged(sender As Object, e As EventArgs)
             If FUpdating Then Return
-            Picker.CustomFormat = DisplayFormat()
+            Picker.CustomFormat = DisplayFormat
             EditorValueChanged(Picker.Value)
             OnTextChanged(e)
         End Sub
 
-        Private Function DisplayFormat() As String
-            Dim f As String = Properties.DisplayFormat.FormatString
-            Return If(String.IsNullOrEmpty(f), Globalization.CultureInfo.CurrentCulture.DateTimeFormat.ShortDatePattern, f)
+        Private Shared ReadOnly Property DisplayFormat As String
+            Get
+                Return Globalization.CultureInfo.CurrentCulture.DateTimeFormat.ShortDatePattern
+            End Get
+        End Property
+
+        ' Nothing, DBNull and DateTime.MinValue (the null date) are shown blank.
+        Private Function IsNullDate() As Boolean
+            Return IsNull(FEditValue) OrElse Not IsDate(FEditValue) OrElse CDate(FEditValue) = System.DateTime.MinValue
         End Function
 
         Protected Overrides Sub ShowEditValue()
-            If IsNull(FEditValue) OrElse Not IsDate(FEditValue) Then
+            If IsNullDate() Then
                 Picker.CustomFormat = " "
             Else
                 Dim d As System.DateTime = CDate(FEditValue)
                 If d < Picker.MinDate Then d = Picker.MinDate
                 If d > Picker.MaxDate Then d = Picker.MaxDate
                 Picker.Value = d
-                Picker.CustomFormat = DisplayFormat()
+                Picker.CustomFormat = DisplayFormat
             End If
             OnTextChanged(EventArgs.Empty)
         End Sub
@@ -558,7 +535,7 @@ Namespace DevExpress.XtraEditors
 
         Public Overrides Property Text As String
             Get
-                Return If(IsNull(FEditValue) OrElse Not IsDate(FEditValue), "", CDate(FEditValue).ToString(DisplayFormat()))
+                Return If(IsNullDate(), "", CDate(FEditValue).ToString(DisplayFormat))
             End Get
             Set(value As String)
                 If String.IsNullOrEmpty(value) Then EditValue = Nothing Else EditValue = CDate(value)
@@ -594,14 +571,6 @@ Namespace DevExpress.XtraEditors
                 Return CType(FProperties, RepositoryItemSpinEdit)
             End Get
         End Property
-        Public Property Value As Decimal
-            Get
-                Return If(IsNull(FEditValue), 0D, CDec(FEditValue))
-            End Get
-            Set(value As Decimal)
-                EditValue = value
-            End Set
-        End Property
         Public Overrides Property EditValue As Object
             Get
                 Return MyBase.EditValue
@@ -626,11 +595,7 @@ Namespace DevExpress.XtraEditors
         End Property
         Friend Overrides Sub ApplyProperties()
             MyBase.ApplyProperties()
-            Dim num As NumericUpDown = CType(FEditor, NumericUpDown)
-            Dim p As RepositoryItemSpinEdit = Properties
-            If p.MinValue <> 0D OrElse p.MaxValue <> 0D Then num.Minimum = p.MinValue : num.Maximum = p.MaxValue
-            num.Increment = p.Increment
-            num.ReadOnly = p.ReadOnly
+            CType(FEditor, NumericUpDown).ReadOnly = Properties.ReadOnly
         End Sub
     End Class
 
@@ -652,6 +617,7 @@ Namespace DevExpress.XtraEditors
         Protected Overrides Function CreateEditor() As Control
             Dim chk As New CheckBox With {.ThreeState = False}
             AddHandler chk.CheckStateChanged, AddressOf EditorCheckChanged
+            AddHandler chk.CheckedChanged, AddressOf EditorCheckChanged
             Return chk
         End Function
         Public Shadows ReadOnly Property Properties As RepositoryItemCheckEdit
@@ -680,7 +646,7 @@ Namespace DevExpress.XtraEditors
                 Select Case value
                     Case CheckState.Checked : EditValue = Properties.ValueChecked
                     Case CheckState.Unchecked : EditValue = Properties.ValueUnchecked
-                    Case Else : EditValue = Properties.ValueGrayed
+                    Case Else : EditValue = Nothing
                 End Select
             End Set
         End Property
@@ -843,12 +809,6 @@ Namespace DevExpress.XtraEditors
                 EditValue = Math.Min(Math.Max(value, Properties.Minimum), Properties.Maximum)
             End Set
         End Property
-        Public Sub PerformStep()
-            Position += Properties.Step
-        End Sub
-        Public Sub Increment(value As Integer)
-            Position += value
-        End Sub
         Protected Overrides Sub ShowEditValue()
             Bar.Value = Math.Min(Math.Max(Position, Bar.Minimum), Bar.Maximum)
             Bar.Refresh()

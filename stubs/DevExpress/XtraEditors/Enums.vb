@@ -202,13 +202,6 @@ Namespace DevExpress.XtraEditors.Mask
     Public Class MaskProperties
         Public Property MaskType As MaskType
         Public Property AutoComplete As AutoCompleteType
-        Public Property EditMask As String = ""
-        Public Property IgnoreMaskBlank As Boolean = True
-        Public Property SaveLiteral As Boolean = True
-        Public Property ShowPlaceHolders As Boolean = True
-        Public Property UseMaskAsDisplayFormat As Boolean
-        Public Property BeepOnError As Boolean
-        Public Property PlaceHolder As Char = "_"c
     End Class
 End Namespace
 

@@ -16,12 +16,6 @@ Namespace DevExpress.XtraEditors.Repository
             AddHandler Appearance.Changed, AddressOf AppearanceChanged
         End Sub
 
-        Public ReadOnly Property OwnerEdit As BaseEdit
-            Get
-                Return FOwner
-            End Get
-        End Property
-
         ' Tells the owning editor to show the changed settings.
         Protected Sub OnPropertiesChanged()
             If FOwner IsNot Nothing Then FOwner.ApplyProperties()
@@ -42,21 +36,16 @@ Namespace DevExpress.XtraEditors.Repository
 
         Public Property Name As String = ""
         Public Property AccessibleRole As AccessibleRole
-        Public Property AccessibleName As String
-        Public Property AccessibleDescription As String
         Public ReadOnly Property Appearance As New AppearanceObject
         Public ReadOnly Property AppearanceDisabled As New AppearanceObject
         Public ReadOnly Property AppearanceFocused As New AppearanceObject
         Public ReadOnly Property AppearanceReadOnly As New AppearanceObject
         Public Property AutoHeight As Boolean = True
-        Public Property AllowFocused As Boolean = True
         Public Property BorderStyle As BorderStyles = BorderStyles.Default
         Public Property EditValueChangedFiringMode As EditValueChangedFiringMode
         Public Property ExportMode As ExportMode
         Public ReadOnly Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel
         Public Property NullText As String = ""
-        Public ReadOnly Property DisplayFormat As New FormatInfo
-        Public ReadOnly Property EditFormat As New FormatInfo
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
@@ -111,7 +100,6 @@ Namespace DevExpress.XtraEditors.Repository
                 FScrollBars = value : OnPropertiesChanged()
             End Set
         End Property
-        Public Property WordWrap As Boolean = True
     End Class
 
     Partial Public Class RepositoryItemButtonEdit
@@ -134,8 +122,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public ReadOnly Property AppearanceDropDown As New AppearanceObject
         Public Property PopupResizeMode As ResizeMode
         Public Property ShowDropDown As ShowDropDown = ShowDropDown.SingleClick
-        Public Property CloseOnOuterMouseClick As Boolean = True
-        Public Property PopupBorderStyle As PopupBorderStyles
     End Class
 
     Partial Public Class RepositoryItemComboBox
@@ -145,8 +131,6 @@ Namespace DevExpress.XtraEditors.Repository
         End Sub
         Public ReadOnly Property Items As New ComboBoxItemCollection
         Public Property HighlightedItemStyle As HighlightStyle
-        Public Property DropDownRows As Integer = 7
-        Public Property Sorted As Boolean
     End Class
 
     Partial Public Class RepositoryItemLookUpEdit
@@ -164,8 +148,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property HeaderClickMode As HeaderClickMode
         Public Property SearchMode As SearchMode
         Public Property HighlightedItemStyle As HighlightStyle
-        Public Property ShowHeader As Boolean = True
-        Public Property DropDownRows As Integer = 7
 
         Public Property DataSource As Object
             Get
@@ -209,23 +191,16 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property VistaDisplayMode As DefaultBoolean
         Public Property VistaEditTime As DefaultBoolean
         Public Property WeekNumberRule As WeekNumberRule
-        Public Property MinValue As DateTime = DateTime.MinValue
-        Public Property MaxValue As DateTime = DateTime.MinValue
     End Class
 
     Partial Public Class RepositoryItemSpinEdit
         Inherits RepositoryItemButtonEdit
         Public Property SpinStyle As SpinStyles
-        Public Property MinValue As Decimal
-        Public Property MaxValue As Decimal
-        Public Property Increment As Decimal = 1D
-        Public Property IsFloatValue As Boolean = True
     End Class
 
     Partial Public Class RepositoryItemHyperLinkEdit
         Inherits RepositoryItemButtonEdit
         Public Property Caption As String = ""
-        Public Property SingleClick As Boolean
         Public Property BrowserWindowStyle As System.Diagnostics.ProcessWindowStyle
         Public Property ImageAlignment As HorzAlignment
     End Class
@@ -238,11 +213,8 @@ Namespace DevExpress.XtraEditors.Repository
 
         Public Property CheckStyle As CheckStyles
         Public Property NullStyle As StyleIndeterminate
-        Public Property AllowGrayed As Boolean
-        Public Property ValueGrayed As Object
         Public Property DisplayValueChecked As String = ""
         Public Property DisplayValueUnchecked As String = ""
-        Public Property DisplayValueGrayed As String = ""
         Public Property GlyphAlignment As HorzAlignment
 
         Public Property Caption As String
@@ -298,11 +270,9 @@ Namespace DevExpress.XtraEditors.Repository
         Inherits RepositoryItem
         Private FMaximum As Integer = 100
         Private FMinimum As Integer
-        Public Property [Step] As Integer = 10
         Public Property ProgressKind As ProgressKind
         Public Property ProgressViewStyle As ProgressViewStyle
         Public Property ShowTitle As Boolean
-        Public Property PercentView As Boolean = True
         Public Property Maximum As Integer
             Get
                 Return FMaximum
@@ -323,11 +293,7 @@ Namespace DevExpress.XtraEditors.Repository
 
     Partial Public Class RepositoryItemMarqueeProgressBar
         Inherits RepositoryItem
-        Public Property MarqueeAnimationSpeed As Integer = 100
         Public Property ShowTitle As Boolean
-        Public Property ProgressKind As ProgressKind
-        Public Property ProgressViewStyle As ProgressViewStyle
-        Public Property Stopped As Boolean
     End Class
 
 End Namespace

@@ -115,15 +115,6 @@ Namespace DevExpress.XtraLayout
         Public Property ControlAlignment As ContentAlignment
         Public Property SizeConstraintsType As SizeConstraintsType
         Public Property TextAlignMode As TextAlignModeItem
-        Public Property MinSize As Size
-        Public Property MaxSize As Size
-    End Class
-
-    Partial Public Class EmptySpaceItem
-        Inherits BaseLayoutItem
-        Public Sub New()
-            TextVisible = False
-        End Sub
     End Class
 
     Public Class LayoutGroupItemCollection
@@ -153,7 +144,6 @@ Namespace DevExpress.XtraLayout
         Public Property ExpandButtonMode As DevExpress.Utils.Controls.ExpandButtonMode
         Public Property ExpandButtonVisible As Boolean
         Public Property ExpandOnDoubleClick As Boolean
-        Public Property Expanded As Boolean = True
         Public Property GroupBordersVisible As Boolean = True
     End Class
 
@@ -173,7 +163,6 @@ Namespace DevExpress.XtraLayout
 
         Public ReadOnly Property Appearance As New AppearanceObject
         Public ReadOnly Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel
-        Public Property AllowCustomizationMenu As Boolean
 
         Public Property Root As LayoutControlGroup
             Get
@@ -199,8 +188,18 @@ Namespace DevExpress.XtraLayout
             Invalidate()
         End Sub
 
+        ' Hides the controls of an item or group that is never shown.
+        Private Shared Sub HideItem(it As BaseLayoutItem)
+            If TypeOf it Is LayoutControlItem AndAlso CType(it, LayoutControlItem).Control IsNot Nothing Then CType(it, LayoutControlItem).Control.Visible = False
+            If TypeOf it Is LayoutControlGroup Then
+                For Each child As BaseLayoutItem In CType(it, LayoutControlGroup).Items
+                    HideItem(child)
+                Next
+            End If
+        End Sub
+
         Private Sub PlaceGroup(group As LayoutControlGroup, x As Integer, width As Integer, ByRef y As Integer, isRoot As Boolean)
-            If group.Visibility = DevExpress.XtraLayout.Utils.LayoutVisibility.Never Then Return
+            If group.Visibility = DevExpress.XtraLayout.Utils.LayoutVisibility.Never Then HideItem(group) : Return
             Dim framed As Boolean = group.GroupBordersVisible AndAlso Not isRoot
             If framed AndAlso group.TextVisible Then
                 FCaptions.Add(New KeyValuePair(Of Rectangle, BaseLayoutItem)(New Rectangle(x, y, width, 20), group))
@@ -214,7 +213,7 @@ Namespace DevExpress.XtraLayout
             Next
             Dim ordered As List(Of BaseLayoutItem) = group.Items.OrderBy(Function(i) i.Location.Y).ThenBy(Function(i) i.Location.X).ToList()
             For Each it As BaseLayoutItem In ordered
-                If it.Visibility = DevExpress.XtraLayout.Utils.LayoutVisibility.Never Then Continue For
+                If it.Visibility = DevExpress.XtraLayout.Utils.LayoutVisibility.Never Then HideItem(it) : Continue For
                 If TypeOf it Is LayoutControlGroup Then
                     PlaceGroup(CType(it, LayoutControlGroup), x, width, y, False)
                 ElseIf TypeOf it Is LayoutControlItem Then
