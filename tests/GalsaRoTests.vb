@@ -7,14 +7,6 @@ Imports MySqlConnector
 Public Class GalsaRoTests
     Implements IDisposable
 
-    ''' <summary>
-    ''' The wizard and the run read the default script beside the program (Application.StartupPath), which under the test
-    ''' runner is the runner's folder: the shipped script is put there, as it stands beside the exe.
-    ''' </summary>
-    Public Sub New()
-        File.Copy(Path.Combine(BinDir, "zenneRa_GalsaRo_Quavilor_Default.sql"), Path.Combine(Application.StartupPath, "zenneRa_GalsaRo_Quavilor_Default.sql"), True)
-    End Sub
-
     Public Sub Dispose() Implements IDisposable.Dispose
         ResetSettings(int00000.Product_iCenter)
         MainForm().IntegrationType_Galsaro = Nothing

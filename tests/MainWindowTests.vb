@@ -79,6 +79,8 @@ Public Class MainWindowTests
         Assert.False(f.Visible)
         Dim before = LogText().Length
         f.CloseToolStripMenuItem.PerformClick()
+        ' Application.Exit leaves a quit message for this thread; it is taken here, not by a later test's dialog.
+        Application.DoEvents()
         Assert.Contains("[Program] Closed", LogText().Substring(before))
         Assert.True(f.IsDisposed)
     End Sub

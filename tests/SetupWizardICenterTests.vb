@@ -8,17 +8,8 @@ Public Class SetupWizardICenterTests
 
     Private Const ICenterDb As String = "Server=127.0.0.1;Port=3306;User ID=smartims;Password=smartims;Database=icenter"
 
-    ''' <summary>Save reads iLinxDefault.sql beside the program (Application.StartupPath), which under the test runner is the
-    ''' runner's folder: the shipped script is put there, as it stands beside the exe.</summary>
     Public Sub New()
-        File.Copy(Path.Combine(BinDir, "iLinxDefault.sql"), Path.Combine(Application.StartupPath, "iLinxDefault.sql"), True)
         ResetSettings(int00000.Product_iCenter)
-        ' A program close in an earlier test (Application.Exit) leaves a quit pending that ends the next modal loop at
-        ' once: an empty dialog takes it before the wizard's.
-        Using d As New Form With {.ShowInTaskbar = False}
-            AddHandler d.Shown, Sub() d.Close()
-            d.ShowDialog()
-        End Using
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
