@@ -44,7 +44,8 @@ End Module
 
 ''' <summary>
 ''' While it lives, answers the message boxes and input boxes that the program opens on this thread, and keeps
-''' their texts. Message boxes get Answer; an input box gets Input typed in and OK.
+''' their texts. Message boxes get Answer; an input box gets Input typed in and OK; a file dialog gets FileName typed in
+''' and its Open/Save button.
 ''' </summary>
 Public Class DialogWatcher
     Implements IDisposable
@@ -53,6 +54,7 @@ Public Class DialogWatcher
     Public ReadOnly Texts As New List(Of String)
     Public Property Answer As DialogResult = DialogResult.Yes
     Public Property Input As String = ""
+    Public Property FileName As String = ""
 
     Public Sub New()
         FTimer.Start()
@@ -69,7 +71,15 @@ Public Class DialogWatcher
             If Not f.Modal Then Continue For
             Dim box = f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
             Dim edit = f.Controls.OfType(Of TextBox)().FirstOrDefault()
-            If box IsNot Nothing Then
+            Dim owner = f.GetType().GetField("owner", BindingFlags.Instance Or BindingFlags.NonPublic)
+            If owner IsNot Nothing AndAlso TypeOf owner.GetValue(f) Is FileDialog Then
+                ' Mono's file dialog: its file name box and its Open/Save button.
+                Dim dlg = owner.GetValue(f)
+                Dim member = Function(n As String) GetType(FileDialog).GetField(n, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(dlg)
+                Texts.Add(f.Text & ": " & FileName)
+                CType(member("fileNameComboBox"), ComboBox).Text = FileName
+                CType(member("openSaveButton"), Button).PerformClick()
+            ElseIf box IsNot Nothing Then
                 Texts.Add(f.Text & ": " & CStr(box.GetValue(f)))
                 f.DialogResult = Answer
             ElseIf edit IsNot Nothing AndAlso f.GetType() Is GetType(Form) Then
