@@ -308,6 +308,9 @@ Namespace DevExpress.XtraEditors
             Dim cbo As New ComboBox
             AddHandler cbo.TextChanged, AddressOf EditorTextChanged
             AddHandler cbo.SelectedIndexChanged, AddressOf EditorSelectedIndexChanged
+            ' Without the text editor the value is still shown (in the list or not), but no key edits it.
+            AddHandler cbo.KeyPress, Sub(s, e) e.Handled = e.Handled OrElse Properties.TextEditStyle <> TextEditStyles.Standard
+            AddHandler cbo.KeyDown, Sub(s, e) e.Handled = e.Handled OrElse (Properties.TextEditStyle <> TextEditStyles.Standard AndAlso e.KeyCode = Keys.Delete)
             Return cbo
         End Function
         Public Shadows ReadOnly Property Properties As RepositoryItemComboBox
@@ -362,7 +365,6 @@ Namespace DevExpress.XtraEditors
                 For Each it As Object In Properties.Items
                     Combo.Items.Add(If(it, ""))
                 Next
-                Combo.DropDownStyle = If(Properties.TextEditStyle = TextEditStyles.Standard AndAlso Not Properties.ReadOnly, ComboBoxStyle.DropDown, ComboBoxStyle.DropDownList)
                 Combo.Enabled = Not Properties.ReadOnly
                 ShowEditValue()
             Finally
@@ -470,34 +472,113 @@ Namespace DevExpress.XtraEditors
         End Sub
     End Class
 
-    ' Date editor on a DateTimePicker; EditValue is a DateTime or Nothing (shown blank).
+    ' Date editor on a TextBox (a typed date is taken on leaving it or on Enter) with a drop-down month of days
+    ' drawn here (Mono's DateTimePicker and MonthCalendar cannot be used); EditValue is a DateTime or Nothing (shown blank).
     Partial Public Class DateEdit
         Inherits PopupBaseEdit
+
+        Private FDropDown As Form
+        Private FCalendar As TableLayoutPanel
 
         Protected Overrides Function CreateRepositoryItem() As RepositoryItem
             Return New RepositoryItemDateEdit
         End Function
         Protected Overrides Function CreateEditor() As Control
-            Dim dtp As New DateTimePicker With {.Format = DateTimePickerFormat.Custom, .CustomFormat = " "}
-            AddHandler dtp.ValueChanged, AddressOf EditorDateChanged
-            Return dtp
+            Dim box As Control = MyBase.CreateEditor()
+            AddHandler box.Leave, Sub(s, e) CommitText()
+            AddHandler box.KeyDown, Sub(s, e) If e.KeyCode = Keys.Enter Then CommitText()
+            Return box
         End Function
         Public Shadows ReadOnly Property Properties As RepositoryItemDateEdit
             Get
                 Return CType(FProperties, RepositoryItemDateEdit)
             End Get
         End Property
-        Private ReadOnly Property Picker As DateTimePicker
+        Protected Overrides ReadOnly Property ShowsButtons As Boolean
             Get
-                Return CType(FEditor, DateTimePicker)
+                Return True
             End Get
         End Property
 
-        Private Sub EditorDateChanged(sender As Object, e As EventArgs)
-            If FUpdating Then Return
-            Picker.CustomFormat = DisplayFormat
-            EditorValueChanged(Picker.Value)
+        Protected Overrides Sub EditorTextChanged(sender As Object, e As EventArgs)
             OnTextChanged(e)
+        End Sub
+
+        ' An empty box clears the date; text that is no date is replaced by the date held.
+        Private Sub CommitText()
+            Dim d As System.DateTime
+            If FEditor.Text.Trim() = "" Then
+                EditValue = Nothing
+            ElseIf System.DateTime.TryParse(FEditor.Text, d) Then
+                EditValue = d
+            End If
+            ReplaceValue(FEditValue, FEditValue)
+        End Sub
+
+        Protected Overrides Sub OnButtonClick(e As ButtonPressedEventArgs)
+            MyBase.OnButtonClick(e)
+            If Properties.ReadOnly OrElse Not Enabled Then Return
+            If FDropDown IsNot Nothing AndAlso FDropDown.Visible Then
+                CloseDropDown()
+                Return
+            End If
+            If FDropDown Is Nothing Then
+                ' A borderless form (a ToolStripDropDown keeps Mono's keyboard after it closes); Escape or leaving it closes it.
+                FCalendar = New TableLayoutPanel With {.ColumnCount = 7, .Dock = DockStyle.Fill, .Margin = Padding.Empty, .BorderStyle = BorderStyle.FixedSingle, .Font = Font, .BackColor = SystemColors.Window}
+                FDropDown = New Form With {.FormBorderStyle = FormBorderStyle.None, .ShowInTaskbar = False, .StartPosition = FormStartPosition.Manual, .ClientSize = New Size(7 * 30 + 2, 9 * 22 + 2), .KeyPreview = True}
+                FDropDown.Controls.Add(FCalendar)
+                AddHandler FDropDown.Deactivate, Sub(s, a) FDropDown.Hide()
+                AddHandler FDropDown.KeyDown, Sub(s, k) If k.KeyCode = Keys.Escape Then CloseDropDown()
+            End If
+            ShowMonth(If(IsNullDate(), System.DateTime.Today, CDate(FEditValue)))
+            FDropDown.Location = PointToScreen(New Point(0, Height))
+            FDropDown.Show(FindForm())
+        End Sub
+
+        ' Fills the drop-down with the month of the given day: arrows to the months around it, the days of six weeks, and Today.
+        Private Sub ShowMonth(day As System.DateTime)
+            Dim month As New System.DateTime(day.Year, day.Month, 1)
+            Dim format As Globalization.DateTimeFormatInfo = Globalization.CultureInfo.CurrentCulture.DateTimeFormat
+            FCalendar.SuspendLayout()
+            FCalendar.Controls.Clear()
+            AddCalendarButton("<", Sub() ShowMonth(month.AddMonths(-1)))
+            Dim title As New Label With {.Text = month.ToString("MMMM yyyy"), .TextAlign = ContentAlignment.MiddleCenter, .Dock = DockStyle.Fill, .Margin = Padding.Empty}
+            FCalendar.Controls.Add(title)
+            FCalendar.SetColumnSpan(title, 5)
+            AddCalendarButton(">", Sub() ShowMonth(month.AddMonths(1)))
+            For i As Integer = 0 To 6
+                FCalendar.Controls.Add(New Label With {.Text = format.ShortestDayNames((format.FirstDayOfWeek + i) Mod 7), .Size = New Size(30, 22), .TextAlign = ContentAlignment.MiddleCenter, .Margin = Padding.Empty})
+            Next
+            Dim first As System.DateTime = month.AddDays(-((month.DayOfWeek - format.FirstDayOfWeek + 7) Mod 7))
+            For i As Integer = 0 To 41
+                Dim d As System.DateTime = first.AddDays(i)
+                Dim btn As Button = AddCalendarButton(d.Day.ToString(), Sub() PickDate(d))
+                If d.Month <> month.Month Then btn.ForeColor = SystemColors.GrayText
+                If Not IsNullDate() AndAlso d = CDate(FEditValue).Date Then btn.BackColor = SystemColors.Highlight : btn.ForeColor = SystemColors.HighlightText
+            Next
+            Dim today As Button = AddCalendarButton("Today: " & System.DateTime.Today.ToString(DisplayFormat), Sub() PickDate(System.DateTime.Today))
+            today.Width = 7 * 30
+            FCalendar.SetColumnSpan(today, 7)
+            FCalendar.ResumeLayout()
+        End Sub
+
+        Private Function AddCalendarButton(text As String, click As Action) As Button
+            Dim btn As New Button With {.Text = text, .Size = New Size(30, 22), .Margin = Padding.Empty, .FlatStyle = FlatStyle.Flat}
+            btn.FlatAppearance.BorderSize = 0
+            AddHandler btn.Click, Sub(s, e) click()
+            FCalendar.Controls.Add(btn)
+            Return btn
+        End Function
+
+        Private Sub PickDate(d As System.DateTime)
+            CloseDropDown()
+            EditValue = d
+        End Sub
+
+        Private Sub CloseDropDown()
+            FDropDown.Hide()
+            FindForm()?.Activate()
+            FEditor.Focus()
         End Sub
 
         Private Shared ReadOnly Property DisplayFormat As String
@@ -512,16 +593,7 @@ Namespace DevExpress.XtraEditors
         End Function
 
         Protected Overrides Sub ShowEditValue()
-            If IsNullDate() Then
-                Picker.CustomFormat = " "
-            Else
-                Dim d As System.DateTime = CDate(FEditValue)
-                If d < Picker.MinDate Then d = Picker.MinDate
-                If d > Picker.MaxDate Then d = Picker.MaxDate
-                Picker.Value = d
-                Picker.CustomFormat = DisplayFormat
-            End If
-            OnTextChanged(EventArgs.Empty)
+            FEditor.Text = Text
         End Sub
 
         Public Property DateTime As System.DateTime
@@ -541,11 +613,6 @@ Namespace DevExpress.XtraEditors
                 If String.IsNullOrEmpty(value) Then EditValue = Nothing Else EditValue = CDate(value)
             End Set
         End Property
-
-        Friend Overrides Sub ApplyProperties()
-            MyBase.ApplyProperties()
-            Picker.Enabled = Not Properties.ReadOnly
-        End Sub
     End Class
 
     ' Number editor on a NumericUpDown; EditValue is a Decimal.
@@ -821,15 +888,49 @@ Namespace DevExpress.XtraEditors
         End Sub
     End Class
 
+    ' Marquee bar drawn here (Mono's ProgressBar does not animate its marquee): a block runs across on a timer,
+    ' with the Text written over it when Properties.ShowTitle is set.
     Partial Public Class MarqueeProgressBarControl
         Inherits BaseEdit
 
+        Private FTimer As Timer
+        Private FOffset As Integer
+
+        Public Sub New()
+            DoubleBuffered = True
+            ResizeRedraw = True
+            FTimer = New Timer With {.Interval = 40}
+            AddHandler FTimer.Tick, Sub(s, e)
+                                        FOffset += 6
+                                        Invalidate()
+                                    End Sub
+        End Sub
         Protected Overrides Function CreateRepositoryItem() As RepositoryItem
             Return New RepositoryItemMarqueeProgressBar
         End Function
-        Protected Overrides Function CreateEditor() As Control
-            Return New ProgressBar With {.Style = ProgressBarStyle.Marquee, .MarqueeAnimationSpeed = 100}
-        End Function
+
+        Protected Overrides Sub OnHandleCreated(e As EventArgs)
+            MyBase.OnHandleCreated(e)
+            FTimer.Start()
+        End Sub
+        Protected Overrides Sub OnHandleDestroyed(e As EventArgs)
+            FTimer.Stop()
+            MyBase.OnHandleDestroyed(e)
+        End Sub
+        Protected Overrides Sub OnTextChanged(e As EventArgs)
+            MyBase.OnTextChanged(e)
+            Invalidate()
+        End Sub
+
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            MyBase.OnPaint(e)
+            Dim r As Rectangle = ClientRectangle
+            Dim w As Integer = Math.Max(r.Width \ 4, 1)
+            e.Graphics.FillRectangle(SystemBrushes.Window, r)
+            e.Graphics.FillRectangle(SystemBrushes.Highlight, FOffset Mod (r.Width + w) - w, 2, w, r.Height - 4)
+            e.Graphics.DrawRectangle(SystemPens.ControlDark, 0, 0, r.Width - 1, r.Height - 1)
+            If Properties.ShowTitle Then TextRenderer.DrawText(e.Graphics, Text, Font, r, ForeColor, TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter Or TextFormatFlags.EndEllipsis)
+        End Sub
         Public Shadows ReadOnly Property Properties As RepositoryItemMarqueeProgressBar
             Get
                 Return CType(FProperties, RepositoryItemMarqueeProgressBar)
