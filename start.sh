@@ -4,7 +4,7 @@
 set -euo pipefail
 cd "$(dirname "$0")"
 bash stubs/server/start-server.sh
-dotnet build src/SmartIMSFileIntegration.vbproj -nologo -v q
+dotnet build src/SmartIMSFileIntegration.vbproj -nologo -v q -clp:ErrorsOnly
 cd src/bin/Debug/net48
 export MONO_IOMAP=all
 if [ -n "${DISPLAY:-}" ]; then exec mono SmartIMSFileIntegration.exe "$@"; fi

@@ -3,7 +3,7 @@
 set -euo pipefail
 cd "$(dirname "$0")/.."
 bash stubs/server/start-server.sh
-dotnet build tests/SmartIMSFileIntegration.Tests.vbproj -nologo -v q
+dotnet build tests/SmartIMSFileIntegration.Tests.vbproj -nologo -v q -clp:ErrorsOnly
 out=tests/bin/Debug/net48
 # The runner is run from the program's folder, so that Application.StartupPath is that folder, as it is for the exe.
 cp ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net472/* "$out/"
