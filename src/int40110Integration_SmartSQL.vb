@@ -124,8 +124,7 @@ Public Class int40110Integration_SmartSQL
     End Sub
 
     ''' <summary>
-    ''' Writes the sales master and detail through the generic template, each to its own workbook
-    ''' named &lt;file name&gt;_&lt;worksheet name&gt; whose sheet carries that worksheet name.
+    ''' Reads the sales master and detail and writes them to the sales file.
     ''' </summary>
     Private Sub ExportSalesInformation()
         Try
@@ -141,12 +140,12 @@ Public Class int40110Integration_SmartSQL
             lblProgressMain.Text = "Export Sales Master - Integration [" & pbarControlMain.Position.ToString & "]/[" & pbarControlMain.Properties.Maximum & "]"
             lblProgressMain.Visible = True
             System.Windows.Forms.Application.DoEvents()
-            ExportSalesFile(FSmartIntegration.DoExportFile, sExportFilePath, SmartClientEmbeddedDB.Instance.WSNameMSales_SmartSQL, sExt)
+            Dim dsMaster As DataSet = FSmartIntegration.DoExportFile
 
             pbarControlMain.Position = 2
             lblProgressMain.Text = "Export Sales Detail - Integration [" & pbarControlMain.Position.ToString & "]/[" & pbarControlMain.Properties.Maximum & "]"
             System.Windows.Forms.Application.DoEvents()
-            ExportSalesFile(FSmartIntegration.DoExportDetailFile, sExportFilePath, SmartClientEmbeddedDB.Instance.WSNameDSales_SmartSQL, sExt)
+            ExportSalesFile(dsMaster, FSmartIntegration.DoExportDetailFile, sExportFilePath, sExt)
 
             Call Display_Label_Status("Export Sales Information Completed.", False)
         Catch ex As Exception
@@ -157,24 +156,34 @@ Public Class int40110Integration_SmartSQL
     End Sub
 
     ''' <summary>
-    ''' An existing file is kept: the new one gets the time in brackets before its extension.
+    ''' Writes one workbook, &lt;file name&gt;&lt;ext&gt;: the master's sheet then the detail's, each run
+    ''' through the generic template and named by its worksheet name. An existing file is kept:
+    ''' the new one gets the time in brackets before its extension.
     ''' </summary>
-    Private Sub ExportSalesFile(ByVal dsExport As DataSet, ByVal sExportFilePath As String, ByVal sSheetName As String, ByVal sExt As String)
-        Dim strFilePath As String = sExportFilePath & SmartClientEmbeddedDB.Instance.FileNameSales_SmartSQL & "_" & sSheetName
+    Private Sub ExportSalesFile(ByVal dsMaster As DataSet, ByVal dsDetail As DataSet, ByVal sExportFilePath As String, ByVal sExt As String)
+        Dim strFilePath As String = sExportFilePath & SmartClientEmbeddedDB.Instance.FileNameSales_SmartSQL
         If File.Exists(strFilePath & sExt) Then strFilePath = strFilePath & "(" & Now.ToString("yyyy-MM-dd HHmmss") & ")"
         strFilePath = strFilePath & sExt
 
+        ' The detail is run into a temporary file and read back, then copied into the master's workbook.
+        Dim strDetailFilePath As String = Path.Combine(Path.GetTempPath, Guid.NewGuid.ToString & sExt)
+        Dim XlsDetail As FlexCel.XlsAdapter.XlsFile = RunSalesTemplate(dsDetail, strDetailFilePath, SmartClientEmbeddedDB.Instance.WSNameDSales_SmartSQL, sExt)
+        File.Delete(strDetailFilePath)
+        Dim Xls As FlexCel.XlsAdapter.XlsFile = RunSalesTemplate(dsMaster, strFilePath, SmartClientEmbeddedDB.Instance.WSNameMSales_SmartSQL, sExt)
+        Xls.InsertAndCopySheets(1, Xls.SheetCount + 1, 1, XlsDetail)
+        Xls.Save(strFilePath)
+    End Sub
+
+    Private Function RunSalesTemplate(ByVal dsExport As DataSet, ByVal strFilePath As String, ByVal sSheetName As String, ByVal sExt As String) As FlexCel.XlsAdapter.XlsFile
         eRptMaster.ClearTables()
         eRptMaster.AddTable(dsExport)
         eRptMaster.Run(FSmartIntegration.ExportTemplateFilePath & "Generic Reports.template" & sExt, strFilePath)
-        If sSheetName <> String.Empty Then
-            Dim Xls As New FlexCel.XlsAdapter.XlsFile(True)
-            Xls.Open(strFilePath)
-            Xls.ActiveSheet = 1
-            Xls.SheetName = sSheetName
-            Xls.Save(strFilePath)
-        End If
-    End Sub
+        Dim Xls As New FlexCel.XlsAdapter.XlsFile(True)
+        Xls.Open(strFilePath)
+        Xls.ActiveSheet = 1
+        Xls.SheetName = sSheetName
+        Return Xls
+    End Function
 
     Private Sub Reset_Label_ProgressBar()
         lblProgressMain.Text = ""

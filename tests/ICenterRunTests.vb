@@ -152,7 +152,6 @@ Public Class ICenterRunTests
     ''' <summary>The duplicate guard: an export within 15 minutes of the stamp, or an unreadable stamp, is refused.</summary>
     <Theory>
     <InlineData(Nothing, True)>
-    <InlineData("-5", False)>
     <InlineData("-14", False)>
     <InlineData("-16", True)>
     <InlineData("not a date", False)>

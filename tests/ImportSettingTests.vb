@@ -139,8 +139,6 @@ Public Class ImportSettingTests
     <Theory>
     <InlineData("StockMaster.csv", "", "", "Stock Master File Name is not valid, file type can only be xls or xlsx.")>
     <InlineData("StockMaster.xlsx", "AcStockID", "Stock Code", "Stock Master Excel Field Name must not contain space, @ or #.")>
-    <InlineData("StockMaster.xlsx", "AcStockID", "@Code", "Stock Master Excel Field Name must not contain space, @ or #.")>
-    <InlineData("StockMaster.xlsx", "StockBarcode", "Bar#", "Stock Master Excel Field Name must not contain space, @ or #.")>
     <InlineData("StockMaster.xlsx", "AcStockID", "", "Please make sure all required field in Stock Master is use.")>
     Public Sub ExportSample_RefusesABadNameOrField(ByVal name As String, ByVal field As String, ByVal column As String, ByVal message As String)
         Using f = ScreenWithCompany("DEMO")

@@ -1,8 +1,9 @@
+Imports NPOI.SS.UserModel
 Imports NPOI.XSSF.UserModel
 
 ''' <summary>
-''' Jobs 7 and 10 for SmartSQL: its setup wizard and its stock run. SQL Server has no stand-in, so both stop where
-''' the program reaches the database.
+''' Jobs 7 and 10 for SmartSQL: its setup wizard, its stock run and its sales file. SQL Server has no stand-in, so
+''' the wizard and the runs stop where the program reaches the database.
 ''' </summary>
 <Collection("Program")>
 Public Class SmartSQLTests
@@ -139,6 +140,34 @@ Public Class SmartSQLTests
             Assert.Equal(message = "", CallPrivate(f, "ValidateSalesConfig"))
             If message = "" Then Assert.Empty(w.Texts) Else Assert.StartsWith("Warning: " & message, w.AllText)
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub SalesFile_HoldsTheMasterAndDetailSheetsInOneWorkbook()
+        ' DoExportFile and DoExportDetailFile need SQL Server: their DataSets are built here in the same shape.
+        ResetSettings(int00000.Product_SmartSQL)
+        Dim ecd = SmartClientEmbeddedDB.Instance
+        ecd.FileNameSales_SmartSQL = "CashSales" : ecd.WSNameMSales_SmartSQL = "Master" : ecd.WSNameDSales_SmartSQL = "Detail"
+        Dim master As New DataSet("Export"), detail As New DataSet("Export")
+        master.Tables.Add("Table").Columns.Add("DocumentNo") : master.Tables(0).Columns.Add("Amount", GetType(Decimal))
+        master.Tables(0).Rows.Add("CS-0001", 12.5D)
+        detail.Tables.Add("Table").Columns.Add("DocumentNo") : detail.Tables(0).Columns.Add("ItemNo", GetType(Integer))
+        detail.Tables(0).Rows.Add("CS-0001", 1) : detail.Tables(0).Rows.Add("CS-0001", 2)
+        Dim dir = Path.Combine(Path.GetTempPath(), "sqlsales_" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(dir)
+
+        Using run As New int40110Integration_SmartSQL(int00000.Export_Sales_SmartSQL)
+            SetField(run, "FSmartIntegration", New SmartIntegration_SmartSQL)
+            CallPrivate(run, "ExportSalesFile", master, detail, dir & "\", ".xls")
+        End Using
+        Assert.Equal({"CashSales.xls"}, Directory.GetFiles(dir).Select(Function(f) Path.GetFileName(f)))
+        Dim wb As IWorkbook
+        Using fs As New FileStream(Path.Combine(dir, "CashSales.xls"), FileMode.Open) : wb = WorkbookFactory.Create(fs) : End Using
+        Dim text = Function(s As ISheet) Enumerable.Range(0, s.LastRowNum + 1).Select(Function(r) String.Join(",", s.GetRow(r).Cells.Select(Function(c) c.ToString())))
+        Assert.Equal({"Master", "Detail"}, Enumerable.Range(0, wb.NumberOfSheets).Select(Function(i) wb.GetSheetName(i)))
+        Assert.Equal({"DocumentNo,Amount", "CS-0001,12.5"}, text(wb.GetSheet("Master")))
+        Assert.Equal({"DocumentNo,ItemNo", "CS-0001,1", "CS-0001,2"}, text(wb.GetSheet("Detail")))
+        Directory.Delete(dir, True)
     End Sub
 
 End Class

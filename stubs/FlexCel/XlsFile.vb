@@ -165,6 +165,45 @@ Namespace FlexCel.XlsAdapter
         End Function
 
         ''' <summary>
+        ''' Inserts copies of SheetCount sheets of SourceWorkbook, from SourceSheet on, before DestSheet
+        ''' (SheetCount + 1 adds them at the end), keeping their names, values, formulas and number formats.
+        ''' </summary>
+        Public Sub InsertAndCopySheets(ByVal SourceSheet As Integer, ByVal DestSheet As Integer, ByVal SheetCount As Integer, ByVal SourceWorkbook As XlsFile)
+            Dim Styles As New Dictionary(Of String, ICellStyle)
+            For i As Integer = 0 To SheetCount - 1
+                Dim Name As String = SourceWorkbook.Workbook.GetSheetName(SourceSheet - 1 + i)
+                CopySheet(SourceWorkbook.Workbook.GetSheetAt(SourceSheet - 1 + i), FWorkbook.CreateSheet(Name), Styles)
+                FWorkbook.SetSheetOrder(Name, DestSheet - 1 + i)
+            Next
+        End Sub
+
+        ''' <summary>Copies each cell's value or formula and number format; Styles holds the target's style for each format.</summary>
+        Private Shared Sub CopySheet(ByVal SrcSheet As ISheet, ByVal DstSheet As ISheet, ByVal Styles As Dictionary(Of String, ICellStyle))
+            Dim Target As IWorkbook = DstSheet.Workbook
+            For r As Integer = 0 To SrcSheet.LastRowNum
+                Dim SrcRow As IRow = SrcSheet.GetRow(r)
+                If SrcRow Is Nothing Then Continue For
+                Dim DstRow As IRow = DstSheet.CreateRow(r)
+                For Each SrcCell As ICell In SrcRow.Cells
+                    Dim DstCell As ICell = DstRow.CreateCell(SrcCell.ColumnIndex)
+                    Select Case SrcCell.CellType
+                        Case CellType.Numeric : DstCell.SetCellValue(SrcCell.NumericCellValue)
+                        Case CellType.String : DstCell.SetCellValue(SrcCell.StringCellValue)
+                        Case CellType.Boolean : DstCell.SetCellValue(SrcCell.BooleanCellValue)
+                        Case CellType.Formula : DstCell.SetCellFormula(SrcCell.CellFormula)
+                        Case CellType.Error : DstCell.SetCellErrorValue(SrcCell.ErrorCellValue)
+                    End Select
+                    Dim Fmt As String = SrcCell.CellStyle.GetDataFormatString()
+                    If Not Styles.ContainsKey(Fmt) Then
+                        Styles(Fmt) = Target.CreateCellStyle()
+                        Styles(Fmt).DataFormat = Target.CreateDataFormat().GetFormat(Fmt)
+                    End If
+                    DstCell.CellStyle = Styles(Fmt)
+                Next
+            Next
+        End Sub
+
+        ''' <summary>
         ''' The workbook itself when FileName's extension asks for its own format (or is neither .xls
         ''' nor .xlsx); else a copy in the other format holding each sheet's values, formulas and number
         ''' formats.
@@ -182,29 +221,7 @@ Namespace FlexCel.XlsAdapter
 
             Dim Styles As New Dictionary(Of String, ICellStyle)
             For s As Integer = 0 To Source.NumberOfSheets - 1
-                Dim SrcSheet As ISheet = Source.GetSheetAt(s)
-                Dim DstSheet As ISheet = Target.CreateSheet(SrcSheet.SheetName)
-                For r As Integer = 0 To SrcSheet.LastRowNum
-                    Dim SrcRow As IRow = SrcSheet.GetRow(r)
-                    If SrcRow Is Nothing Then Continue For
-                    Dim DstRow As IRow = DstSheet.CreateRow(r)
-                    For Each SrcCell As ICell In SrcRow.Cells
-                        Dim DstCell As ICell = DstRow.CreateCell(SrcCell.ColumnIndex)
-                        Select Case SrcCell.CellType
-                            Case CellType.Numeric : DstCell.SetCellValue(SrcCell.NumericCellValue)
-                            Case CellType.String : DstCell.SetCellValue(SrcCell.StringCellValue)
-                            Case CellType.Boolean : DstCell.SetCellValue(SrcCell.BooleanCellValue)
-                            Case CellType.Formula : DstCell.SetCellFormula(SrcCell.CellFormula)
-                            Case CellType.Error : DstCell.SetCellErrorValue(SrcCell.ErrorCellValue)
-                        End Select
-                        Dim Fmt As String = SrcCell.CellStyle.GetDataFormatString()
-                        If Not Styles.ContainsKey(Fmt) Then
-                            Styles(Fmt) = Target.CreateCellStyle()
-                            Styles(Fmt).DataFormat = Target.CreateDataFormat().GetFormat(Fmt)
-                        End If
-                        DstCell.CellStyle = Styles(Fmt)
-                    Next
-                Next
+                CopySheet(Source.GetSheetAt(s), Target.CreateSheet(Source.GetSheetName(s)), Styles)
             Next
             Return Target
         End Function
