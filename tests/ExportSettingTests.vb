@@ -1,5 +1,4 @@
 Imports System.Linq
-Imports FlexCel.XlsAdapter
 
 ''' <summary>Job 9: the Export File Setting screen, against the stand-in server.</summary>
 <Collection("Program")>
@@ -16,27 +15,13 @@ Public Class ExportSettingTests
         Directory.Delete(FFolder, True)
     End Sub
 
-    ''' <summary>The screen shown as the wizard opens it (Load runs), logged in with the saved settings, with a company chosen.</summary>
-    Private Shared Function ScreenWithCompany(ByVal company As String) As int20042ExportSetting
-        ResetSettings(int00000.Product_iCenter)
-        CallPrivate(MainForm(), "SmartConnectionLib_ResetInstance")
-        Dim f As New int20042ExportSetting
-        Using w As New DialogWatcher
-            f.Show()
-            Application.DoEvents()
-            f.cboAcCompany.Text = company
-            Assert.Equal("", w.AllText)
-        End Using
-        Return f
-    End Function
-
     Private Shared Function Fields(ByVal view As DevExpress.XtraGrid.Views.Grid.GridView) As String()
         Return CType(view.DataSource, DataView).Table.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("FileFieldName"))).ToArray()
     End Function
 
     <Fact>
     Public Sub CompanyChosen_GridsShowTheServersColumnsAndTicksEnableTheirFiles()
-        Using f = ScreenWithCompany("DEMO")
+        Using f = SettingScreen(Of int20042ExportSetting)("DEMO")
             Assert.Equal("ZENNERA_DEMO_SALES_INTEGRATION", f.txtExportID.Text)
             Assert.Contains("CustomerName", Fields(f.gvSalesMaster))
             Assert.Contains("ItemQuantity", Fields(f.gvSalesDetail))
@@ -52,7 +37,7 @@ Public Class ExportSettingTests
 
     <Fact>
     Public Sub ExportTableSchema_WritesTheUsedFields()
-        Using f = ScreenWithCompany("DEMO")
+        Using f = SettingScreen(Of int20042ExportSetting)("DEMO")
             Dim row = CType(f.gvSalesMaster.DataSource, DataView).Table.Select("FileFieldName='CustomerName'").Single()
             row("IsUse") = "Y"
             row("FileFieldColumn") = "Customer"
@@ -64,10 +49,7 @@ Public Class ExportSettingTests
                 f.mniExport.PerformClick()
                 Assert.Contains("File Exported.", w.AllText)
             End Using
-            Dim xls As New XlsFile(False)
-            xls.Open(file)
-            Dim cells = Enumerable.Range(1, xls.RowCount).Select(Function(r) String.Join("|", Enumerable.Range(1, 3).Select(Function(c) xls.GetStringFromCell(r, c).Value))).ToList()
-            Assert.Equal({"System Field Name|Excel Field Name|Data Type", "DocumentNo||varchar", "CustomerName|Customer|varchar"}, cells)
+            Assert.Equal({"System Field Name|Excel Field Name|Data Type", "DocumentNo||varchar", "CustomerName|Customer|varchar"}, Cells(file))
         End Using
     End Sub
 
@@ -76,7 +58,7 @@ Public Class ExportSettingTests
     <InlineData("btnExportSalesDetailSample")>
     <InlineData("btnExportSalesPaymentSample")>
     Public Sub ExportSample_ShowsTheServersRefusalOfTop(ByVal button As String)
-        Using f = ScreenWithCompany("DEMO")
+        Using f = SettingScreen(Of int20042ExportSetting)("DEMO")
             f.chkIsSalesDetail.Checked = True
             f.chkIsSalesPayment.Checked = True
             Dim file = Path.Combine(FFolder, "Sample.xlsx")
@@ -90,7 +72,7 @@ Public Class ExportSettingTests
 
     <Fact>
     Public Sub Save_WithMissingFolder_ShowsTheScreensMessage()
-        Using f = ScreenWithCompany("DEMO")
+        Using f = SettingScreen(Of int20042ExportSetting)("DEMO")
             f.txtExportPath.Text = Path.Combine(FFolder, "missing")
             Using w As New DialogWatcher
                 f.btnSave.PerformClick()
@@ -101,7 +83,7 @@ Public Class ExportSettingTests
 
     <Fact>
     Public Sub Save_ShowsTheServersAnswer()
-        Using f = ScreenWithCompany("SAMPLE")
+        Using f = SettingScreen(Of int20042ExportSetting)("SAMPLE")
             f.txtExportPath.Text = FFolder
             Using w As New DialogWatcher With {.Answer = DialogResult.Yes}
                 f.btnSave.PerformClick()

@@ -1,5 +1,4 @@
 Imports System.Linq
-Imports FlexCel.XlsAdapter
 
 ''' <summary>Job 8: the Import File Setting screen, against the stand-in server.</summary>
 <Collection("Program")>
@@ -16,27 +15,6 @@ Public Class ImportSettingTests
         Directory.Delete(FFolder, True)
     End Sub
 
-    ''' <summary>The screen shown as the wizard opens it (Load runs), logged in with the saved settings, with a company chosen.</summary>
-    Private Shared Function ScreenWithCompany(ByVal company As String) As int20041ImportSetting
-        ResetSettings(int00000.Product_iCenter)
-        CallPrivate(MainForm(), "SmartConnectionLib_ResetInstance")
-        Dim f As New int20041ImportSetting
-        Using w As New DialogWatcher
-            f.Show()
-            Application.DoEvents()
-            f.cboAcCompany.Text = company
-            Assert.Equal("", w.AllText)
-        End Using
-        Return f
-    End Function
-
-    ''' <summary>The texts of a workbook's first sheet, a row a line, cells joined by "|".</summary>
-    Private Shared Function Cells(ByVal file As String) As String()
-        Dim xls As New XlsFile(False)
-        xls.Open(file)
-        Return Enumerable.Range(1, xls.RowCount).Select(Function(r) String.Join("|", Enumerable.Range(1, xls.ColCount).Select(Function(c) xls.GetStringFromCell(r, c).Value))).ToArray()
-    End Function
-
     <Theory>
     <InlineData("btnExportStockSample", "", "", "StockMaster.xlsx", "Company|StockCode|UOM|Description|Price|Barcode")>
     <InlineData("btnExportPOSSample", "chkIsPOSPrice", "", "StockPOSPrice.xlsx", "AcCompanyID|AcLocationID|AcStockID|AcStockUOMID|StockPOSPrice")>
@@ -50,7 +28,7 @@ Public Class ImportSettingTests
     <InlineData("btnExportUDGroup3Sample", "chkIsUDGroup3", "xtpStockUDGroup3", "StockUDGroup3.xls", "AcStockUDGroup3ID|AcStockUDGroup3Desc")>
     Public Sub ExportSample_WritesTheTypesUsedFieldsAsHeader(ByVal button As String, ByVal check As String, ByVal page As String, ByVal name As String, ByVal header As String)
         ' DEMO's saved stock format maps its fields to the sample profile's file columns; the other types use their field names.
-        Using f = ScreenWithCompany("DEMO")
+        Using f = SettingScreen(Of int20041ImportSetting)("DEMO")
             If check <> "" Then CType(GetField(f, check), DevExpress.XtraEditors.CheckEdit).Checked = True
             If page <> "" Then f.xtcStockGrouping.SelectedTabPage = CType(GetField(f, page), DevExpress.XtraTab.XtraTabPage)
             ' The last type is given an .xls name, which takes the .xls template.
@@ -66,7 +44,7 @@ Public Class ImportSettingTests
 
     <Fact>
     Public Sub ExportTableSchema_FromTheStockGridsMenu_WritesTheUsedFields()
-        Using f = ScreenWithCompany("DEMO")
+        Using f = SettingScreen(Of int20041ImportSetting)("DEMO")
             Dim row = CType(f.gvStock.DataSource, DataView).Table.Select("FileFieldName='AcStockBrandID'").Single()
             row("IsUse") = "Y"
             Dim file = Path.Combine(FFolder, "Stock Master Schema.xlsx")
@@ -85,7 +63,7 @@ Public Class ImportSettingTests
 
     <Fact>
     Public Sub Save_ShowsTheServersAnswer()
-        Using f = ScreenWithCompany("SAMPLE")
+        Using f = SettingScreen(Of int20041ImportSetting)("SAMPLE")
             f.txtImportPath.Text = FFolder
             Using w As New DialogWatcher With {.Answer = DialogResult.Yes}
                 f.btnSave.PerformClick()
@@ -105,7 +83,7 @@ Public Class ImportSettingTests
     <InlineData("no file name", "Error: Stock Master File Name cannot be empty.")>
     <InlineData("brand without its ID", "Error: Please make sure all required field in Stock Brand is use.")>
     Public Sub Save_StopsWithTheScreensMessage(ByVal fault As String, ByVal message As String)
-        Using f = ScreenWithCompany("DEMO")
+        Using f = SettingScreen(Of int20041ImportSetting)("DEMO")
             f.txtImportPath.Text = FFolder
             Select Case fault
                 Case "no company" : f.txtImportID.Text = ""
@@ -141,7 +119,7 @@ Public Class ImportSettingTests
     <InlineData("StockMaster.xlsx", "AcStockID", "Stock Code", "Stock Master Excel Field Name must not contain space, @ or #.")>
     <InlineData("StockMaster.xlsx", "AcStockID", "", "Please make sure all required field in Stock Master is use.")>
     Public Sub ExportSample_RefusesABadNameOrField(ByVal name As String, ByVal field As String, ByVal column As String, ByVal message As String)
-        Using f = ScreenWithCompany("DEMO")
+        Using f = SettingScreen(Of int20041ImportSetting)("DEMO")
             f.txtImportStockFileName.Text = name
             If field <> "" Then
                 Dim row = CType(f.gvStock.DataSource, DataView).Table.Select("FileFieldName='" & field & "'").Single()

@@ -20,6 +20,27 @@ Public Module TestSupport
         Return Global.SmartIMSFileIntegration.My.MyProject.Forms.int00000
     End Function
 
+    ''' <summary>A setting screen shown as the wizard opens it (Load runs), logged in with the saved settings, with a company chosen.</summary>
+    Public Function SettingScreen(Of T As {Form, New})(ByVal company As String) As T
+        ResetSettings(int00000.Product_iCenter)
+        CallPrivate(MainForm(), "SmartConnectionLib_ResetInstance")
+        Dim f As New T
+        Using w As New DialogWatcher
+            f.Show()
+            Application.DoEvents()
+            GetField(f, "cboAcCompany").Text = company
+            Assert.Equal("", w.AllText)
+        End Using
+        Return f
+    End Function
+
+    ''' <summary>The texts of a workbook's first sheet, a row a line, cells joined by "|".</summary>
+    Public Function Cells(ByVal file As String) As String()
+        Dim xls As New FlexCel.XlsAdapter.XlsFile(False)
+        xls.Open(file)
+        Return Enumerable.Range(1, xls.RowCount).Select(Function(r) String.Join("|", Enumerable.Range(1, xls.ColCount).Select(Function(c) xls.GetStringFromCell(r, c).Value))).ToArray()
+    End Function
+
     Public Function LogText() As String
         Dim f = SmartFileLogger.Instance.LogFileName
         Return If(File.Exists(f), File.ReadAllText(f), "")
