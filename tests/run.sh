@@ -6,7 +6,7 @@ bash stubs/server/start-server.sh
 dotnet build tests/SmartIMSFileIntegration.Tests.vbproj -nologo -v q -clp:ErrorsOnly
 out=tests/bin/Debug/net48
 # The runner is run from the program's folder, so that Application.StartupPath is that folder, as it is for the exe.
-cp ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net472/* "$out/"
+cp "${NUGET_PACKAGES:-$HOME/.nuget/packages}"/xunit.runner.console/2.9.3/tools/net472/* "$out/"
 set +e
 MONO_IOMAP=all xvfb-run -a -s "-screen 0 1280x1024x24" mono "$out/xunit.console.exe" "$out/SmartIMSFileIntegration.Tests.dll" \
   -noshadow -parallel none -xml "$out/results.xml" "$@"
