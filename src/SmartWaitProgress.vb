@@ -63,7 +63,7 @@ Public Class SmartWaitProgress
         ' 
         SyncLock SharedData
             SharedData.ProgressText = String.Empty
-            ' The form thread leaves its loop once it sees this flag.
+            ' The form thread leaves its loop and disposes of its form once it sees this flag.
             SharedData.ReadyToHideMarquee = True
         End SyncLock
 
@@ -105,6 +105,7 @@ Public Class SmartWaitProgress
             End SyncLock
             Application.DoEvents()
         Loop
+        ProgressForm.Dispose()
     End Sub
 
 End Class

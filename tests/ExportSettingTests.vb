@@ -23,12 +23,17 @@ Public Class ExportSettingTests
     Public Sub CompanyChosen_GridsShowTheServersColumnsAndTicksEnableTheirFiles()
         Using f = SettingScreen(Of int20042ExportSetting)("DEMO")
             Assert.Equal("ZENNERA_DEMO_SALES_INTEGRATION", f.txtExportID.Text)
+            Assert.Equal("/tmp/ilinx/Export\", f.txtExportPath.Text)
+            Assert.Equal("DemoSalesMaster_*.xlsx", f.txtExportSalesMasterFile.Text)
+            Assert.Equal("Master", f.txtSalesMasterSheetName.Text)
+            Assert.True(f.chkIsSalesDetail.Checked)
             Assert.Contains("CustomerName", Fields(f.gvSalesMaster))
             Assert.Contains("ItemQuantity", Fields(f.gvSalesDetail))
             Assert.Contains("PaymentAmount", Fields(f.gvSalesPayment))
             Dim docNo = CType(f.gvSalesMaster.DataSource, DataView).Table.Select("FileFieldName='DocumentNo'").Single()
             Assert.Equal("Y", docNo("IsRequired"))
             Assert.Equal("Y", docNo("IsUse"))
+            Assert.Equal("DocNo", docNo("FileFieldColumn"))
             Assert.False(f.gcSalesPayment.Enabled)
             f.chkIsSalesPayment.Checked = True
             Assert.True(f.gcSalesPayment.Enabled)
@@ -49,7 +54,7 @@ Public Class ExportSettingTests
                 f.mniExport.PerformClick()
                 Assert.Contains("File Exported.", w.AllText)
             End Using
-            Assert.Equal({"System Field Name|Excel Field Name|Data Type", "DocumentNo||varchar", "CustomerName|Customer|varchar"}, Cells(file))
+            Assert.Equal({"System Field Name|Excel Field Name|Data Type", "DocumentNo|DocNo|varchar", "DocumentDate|DocDate|date", "CustomerName|Customer|varchar", "DocumentAmount|Amount|decimal"}, Cells(file))
         End Using
     End Sub
 

@@ -18,7 +18,7 @@ Public Class ImportSettingTests
     <Theory>
     <InlineData("btnExportStockSample", "", "", "StockMaster.xlsx", "Company|StockCode|UOM|Description|Price|Barcode")>
     <InlineData("btnExportPOSSample", "chkIsPOSPrice", "", "StockPOSPrice.xlsx", "AcCompanyID|AcLocationID|AcStockID|AcStockUOMID|StockPOSPrice")>
-    <InlineData("btnExportBrandSample", "chkIsBrand", "xtpStockBrand", "StockBrand.xlsx", "AcStockBrandID|AcStockBrandDesc")>
+    <InlineData("btnExportBrandSample", "chkIsBrand", "xtpStockBrand", "StockBrand.xlsx", "BrandCode|BrandName")>
     <InlineData("btnExportGroupSample", "chkIsGroup", "xtpStockGroup", "StockGroup.xlsx", "AcStockGroupID|AcStockGroupDesc")>
     <InlineData("btnExportCategorySample", "chkIsCategory", "xtpStockCategory", "StockCategory.xlsx", "AcStockCategoryID|AcStockCategoryDesc")>
     <InlineData("btnExportColorSample", "chkIsColor", "xtpStockColor", "StockColor.xlsx", "AcStockColorID|AcStockColorDesc")>
@@ -27,7 +27,7 @@ Public Class ImportSettingTests
     <InlineData("btnExportUDGroup2Sample", "chkIsUDGroup2", "xtpStockUDGroup2", "StockUDGroup2.xlsx", "AcStockUDGroup2ID|AcStockUDGroup2Desc")>
     <InlineData("btnExportUDGroup3Sample", "chkIsUDGroup3", "xtpStockUDGroup3", "StockUDGroup3.xls", "AcStockUDGroup3ID|AcStockUDGroup3Desc")>
     Public Sub ExportSample_WritesTheTypesUsedFieldsAsHeader(ByVal button As String, ByVal check As String, ByVal page As String, ByVal name As String, ByVal header As String)
-        ' DEMO's saved stock format maps its fields to the sample profile's file columns; the other types use their field names.
+        ' DEMO's saved stock and brand formats map their fields to file columns; the other types use their field names.
         Using f = SettingScreen(Of int20041ImportSetting)("DEMO")
             If check <> "" Then CType(GetField(f, check), DevExpress.XtraEditors.CheckEdit).Checked = True
             If page <> "" Then f.xtcStockGrouping.SelectedTabPage = CType(GetField(f, page), DevExpress.XtraTab.XtraTabPage)
@@ -62,6 +62,18 @@ Public Class ImportSettingTests
     End Sub
 
     <Fact>
+    Public Sub CompanyChosen_ShowsItsSavedPathTicksAndFileNames()
+        Using f = SettingScreen(Of int20041ImportSetting)("DEMO")
+            Assert.Equal("ILINX_DEMO_STOCK_INTEGRATION", f.txtImportID.Text)
+            Assert.Equal("/tmp/ilinx/Import\", f.txtImportPath.Text)
+            Assert.Equal("StockMaster*.xlsx", f.txtImportStockFileName.Text)
+            Assert.True(f.chkIsBrand.Checked)
+            Assert.False(f.chkIsGroup.Checked)
+            Assert.Equal("StockBrand*.xlsx", f.txtImportBrandFileName.Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Save_ShowsTheServersAnswer()
         Using f = SettingScreen(Of int20041ImportSetting)("SAMPLE")
             f.txtImportPath.Text = FFolder
@@ -71,6 +83,12 @@ Public Class ImportSettingTests
                 Assert.Contains("Error saving import setting." & vbCrLf, w.AllText)
                 Assert.Contains("You have an error in your SQL syntax", w.AllText)
             End Using
+            ' The wait window is gone once the answer has been shown.
+            Dim deadline = Now.AddSeconds(3)
+            While Application.OpenForms.OfType(Of SmartWaitProgressForm)().Any() AndAlso Now < deadline
+                Application.DoEvents()
+            End While
+            Assert.Empty(Application.OpenForms.OfType(Of SmartWaitProgressForm)())
             Assert.Equal(FFolder & "\", f.txtImportPath.Text)
             Dim rows = New SmartCommand("Select * From AcFileIntegrateM Where AcFileIntegrateMID='ILINX_SAMPLE_STOCK_INTEGRATION'").ExecuteDataTable(New SmartAccErrMsgList)
             Assert.Equal(0, rows.Rows.Count)

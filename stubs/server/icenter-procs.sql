@@ -62,4 +62,15 @@ BEGIN
                           EditBy = 'ILINX', EditDate = NOW(), Stamp = Stamp + 1;
 END //
 
+-- Import procedure of the sample brand format ILINX_DEMO_IMPORT_STKBRAND: one call per Excel row, upserting the brand.
+CREATE PROCEDURE PFILINX_DEMO_IMPORT_STKBRAND(IN pBrandCode VARCHAR(20), IN pBrandName VARCHAR(200))
+BEGIN
+  IF IFNULL(pBrandCode, '') = '' THEN
+    SIGNAL SQLSTATE '45000' SET MESSAGE_TEXT = 'Brand code is empty.';
+  END IF;
+  INSERT INTO AcStockBrand (AcStockBrandID, AcStockBrandDesc, CreateBy, CreateDate, EditBy, EditDate, Stamp)
+  VALUES (pBrandCode, pBrandName, 'ILINX', NOW(), 'ILINX', NOW(), 0)
+  ON DUPLICATE KEY UPDATE AcStockBrandDesc = pBrandName, EditBy = 'ILINX', EditDate = NOW(), Stamp = Stamp + 1;
+END //
+
 DELIMITER ;

@@ -1,5 +1,7 @@
 -- Stand-in server: sample rows of the i-Center database, with the sample integration profiles ILINX_DEMO_INTEGRATION
--- (import then export) and ILINX_DEMO_EXPORT (export only). Folders: /tmp/ilinx/Import\ and /tmp/ilinx/Export\.
+-- (import then export) and ILINX_DEMO_EXPORT (export only), and the saved settings that the Import and Export File
+-- Setting screens read for company DEMO (ILINX_DEMO_STOCK_INTEGRATION, ZENNERA_DEMO_SALES_INTEGRATION).
+-- Folders: /tmp/ilinx/Import\ and /tmp/ilinx/Export\.
 USE icenter;
 SET sql_mode = CONCAT(@@sql_mode, ',NO_BACKSLASH_ESCAPES');
 
@@ -74,3 +76,32 @@ INSERT INTO AcFileIntegrateD (AcFileIntegrateDID, AcFileIntegrateMID, AcFileForm
   ('FI-DEMO-1', 'ILINX_DEMO_INTEGRATION', 'ILINX_DEMO_IMPORT_STOCK', 1),
   ('FI-DEMO-2', 'ILINX_DEMO_INTEGRATION', 'ILINX_DEMO_EXPORT_SALES', 2),
   ('FI-DEMO-3', 'ILINX_DEMO_EXPORT', 'ILINX_DEMO_EXPORT_SALES', 1);
+
+-- Saved settings of company DEMO in the Import File Setting screen (stock master and brand files) and the Export File
+-- Setting screen (sales master and detail files); each is also a profile that a run can take.
+INSERT INTO AcFileIntegrateM (AcFileIntegrateMID, AcFileIntegrateMDesc, Active, FileImportDirectory, FileExportDirectory,
+                              CreateBy, CreateDate, EditBy, EditDate) VALUES
+  ('ILINX_DEMO_STOCK_INTEGRATION', 'ILINX_DEMO_STOCK_INTEGRATION', 'Y', '/tmp/ilinx/Import\', '/tmp/ilinx/Import\', 'ILINX', NOW(), 'ILINX', NOW()),
+  ('ZENNERA_DEMO_SALES_INTEGRATION', 'ZENNERA_DEMO_SALES_INTEGRATION', 'Y', '/tmp/ilinx/Export\', '/tmp/ilinx/Export\', 'ILINX', NOW(), 'ILINX', NOW());
+
+INSERT INTO AcFileFormatM (AcFileFormatMID, AcFileFormatMDesc, FormatAction, KeyFields, FormatFileName, FormatQuery,
+                           FormatTemplateFileName, FormatSheetName, CreateBy, CreateDate, EditBy, EditDate) VALUES
+  ('ILINX_DEMO_IMPORT_STKBRAND', 'ILINX_DEMO_IMPORT_STKBRAND', 'IMPORT', 'AcStockBrandID;BrandCode,AcStockBrandDesc;BrandName',
+   'StockBrand*.xlsx', 'Exec PFILINX_DEMO_IMPORT_STKBRAND @BrandCode#s,@BrandName#s', 'Generic Reports.template.xls', '',
+   'ILINX', NOW(), 'ILINX', NOW()),
+  ('ZENNERA_DEMO_EXPORT_SALES_MASTER', 'ZENNERA_DEMO_EXPORT_SALES_MASTER', 'EXPORT', 'DocumentNo;DocNo,DocumentDate;DocDate,DocumentAmount;Amount',
+   'DemoSalesMaster_*.xlsx', 'Select DocumentNo As DocNo, DocumentDate As DocDate, DocumentAmount As Amount From AcCSM Where AcCompanyID=''DEMO'' Order By AcLocationID, DocumentNo',
+   'Generic Reports.template.xlsx', 'Master', 'ILINX', NOW(), 'ILINX', NOW()),
+  ('ZENNERA_DEMO_EXPORT_SALES_DETAIL', 'ZENNERA_DEMO_EXPORT_SALES_DETAIL', 'EXPORT', 'DocumentNo;DocNo,AcStockID;StockCode,ItemQuantity;Qty',
+   'DemoSalesDetail_*.xlsx', 'Select DocumentNo As DocNo, AcStockID As StockCode, ItemQuantity As Qty From Acvw_iLinxAcCSD Where AcCompanyID=''DEMO'' Order By DocumentNo',
+   'Generic Reports.template.xlsx', 'Detail', 'ILINX', NOW(), 'ILINX', NOW());
+
+INSERT INTO AcFileFormatD (AcFileFormatDID, AcFileFormatMID, FileFieldName, FileFieldColumn, FileFieldSequence) VALUES
+  ('FD-DEMO-BRAND-1', 'ILINX_DEMO_IMPORT_STKBRAND', 'AcStockBrandID', 'BrandCode', 1),
+  ('FD-DEMO-BRAND-2', 'ILINX_DEMO_IMPORT_STKBRAND', 'AcStockBrandDesc', 'BrandName', 2);
+
+INSERT INTO AcFileIntegrateD (AcFileIntegrateDID, AcFileIntegrateMID, AcFileFormatMID, FileSequence) VALUES
+  ('FI-DEMO-STOCK-1', 'ILINX_DEMO_STOCK_INTEGRATION', 'ILINX_DEMO_IMPORT_STOCK', 1),
+  ('FI-DEMO-STOCK-2', 'ILINX_DEMO_STOCK_INTEGRATION', 'ILINX_DEMO_IMPORT_STKBRAND', 2),
+  ('FI-DEMO-SALES-1', 'ZENNERA_DEMO_SALES_INTEGRATION', 'ZENNERA_DEMO_EXPORT_SALES_MASTER', 1),
+  ('FI-DEMO-SALES-2', 'ZENNERA_DEMO_SALES_INTEGRATION', 'ZENNERA_DEMO_EXPORT_SALES_DETAIL', 2);
