@@ -22,6 +22,21 @@ Public Class SmartSQLTests
     End Sub
 
     <Fact>
+    Public Sub Wizard_DatabaseListButton_AsksForAServerFirst()
+        ResetSettings(int00000.Product_SmartSQL)
+        Using f As New int20140SetupWizard_SmartSQL, w As New DialogWatcher
+            f.Show()
+            Application.DoEvents()
+            f.cboInstanceName.Text = ""
+            f.wzMain.SelectedPage = f.WizardPage1
+            ' The button that the designer gives the database list, as it stands on screen beside the list.
+            Dim controls = Function(c As Control) c.Controls.Cast(Of Control)()
+            controls(f.cboDatabaseName).SelectMany(controls).OfType(Of Button)().Single().PerformClick()
+            Assert.Equal("Retrieve Database: You must select a server.", w.AllText)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub StockRun_ReadsTheFileAndStopsAtTheDatabaseWithTheErrorLogged()
         ' Settings as the wizard saves them: connection and type in the .dat, paths as read from AcILinxIntegration.
         ' The connection string leaves out the wizard's "Asynchronous Processing", which Mono's client refuses

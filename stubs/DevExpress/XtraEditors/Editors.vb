@@ -235,7 +235,8 @@ Namespace DevExpress.XtraEditors
             End If
             FButtonPanel.Controls.Clear()
             For Each b As EditorButton In Properties.Buttons
-                If Not b.Visible Then Continue For
+                ' A ComboBox draws its own arrow for a Combo button.
+                If Not b.Visible OrElse (b.Kind = ButtonPredefines.Combo AndAlso TypeOf FEditor Is ComboBox) Then Continue For
                 Dim btn As New Button With {.Width = 26, .Margin = Padding.Empty, .Padding = Padding.Empty, .Enabled = b.Enabled, .Tag = b,
                     .Image = If(b.Image, If(String.IsNullOrEmpty(b.Caption), GlyphFor(b.Kind), Nothing)), .Text = b.Caption}
                 btn.Height = Math.Max(Height, 20)
@@ -296,10 +297,17 @@ Namespace DevExpress.XtraEditors
     End Class
 
     ' Combo box on a ComboBox: Properties.Items are its list; EditValue is the text or the chosen item.
+    ' Its other buttons stand beside the list; opening the list is a click on its Combo button.
     Partial Public Class ComboBoxEdit
         Inherits PopupBaseEdit
 
         Public Event SelectedIndexChanged As EventHandler
+
+        Protected Overrides ReadOnly Property ShowsButtons As Boolean
+            Get
+                Return True
+            End Get
+        End Property
 
         Protected Overrides Function CreateRepositoryItem() As RepositoryItem
             Return New RepositoryItemComboBox
@@ -308,6 +316,11 @@ Namespace DevExpress.XtraEditors
             Dim cbo As New ComboBox
             AddHandler cbo.TextChanged, AddressOf EditorTextChanged
             AddHandler cbo.SelectedIndexChanged, AddressOf EditorSelectedIndexChanged
+            AddHandler cbo.DropDown, Sub(s, e)
+                                         For Each b As EditorButton In Properties.Buttons
+                                             If b.Kind = ButtonPredefines.Combo Then PerformButtonClick(b) : Exit For
+                                         Next
+                                     End Sub
             ' Without the text editor the value is still shown (in the list or not), but no key edits it.
             AddHandler cbo.KeyPress, Sub(s, e) e.Handled = e.Handled OrElse Properties.TextEditStyle <> TextEditStyles.Standard
             AddHandler cbo.KeyDown, Sub(s, e) e.Handled = e.Handled OrElse (Properties.TextEditStyle <> TextEditStyles.Standard AndAlso e.KeyCode = Keys.Delete)
