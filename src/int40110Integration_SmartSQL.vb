@@ -71,7 +71,7 @@ Public Class int40110Integration_SmartSQL
 
     ''' <summary>
     ''' Imports every file in sDirPath matching sFileName ('*' allowed), one by one, then moves it
-    ''' to sDirPath + sFolder.
+    ''' to sDirPath + sFolder, which is created when missing.
     ''' </summary>
     Private Sub ImportStockFiles(ByVal bIsStockAdj As Boolean, ByVal sDirPath As String, ByVal sFileName As String, ByVal sFolder As String)
         Dim sJob As String = If(bIsStockAdj, "Import Stock Adjustment", "Import Stock Item")
@@ -101,6 +101,7 @@ Public Class int40110Integration_SmartSQL
                     If bIsIntegrateError Then FSmartIntegration.ErrMessage.Add("The SmartSQL database refused the data of " & file1.Name & ".")
                 End If
                 If FSmartIntegration.ErrMessage.Count = 0 Then
+                    Directory.CreateDirectory(sDirPath & sFolder)
                     Dim strMovePath As String = sDirPath & sFolder & "\" & file1.Name
                     If File.Exists(strMovePath) Then
                         strMovePath = String.Format("{0}{1}\{2}({3:yyyy-MM-dd HHmmss}){4}", sDirPath, sFolder, Path.GetFileNameWithoutExtension(file1.Name), Now, file1.Extension)
