@@ -564,6 +564,18 @@ Public Class SmartClientEmbeddedDB
                 Else
                     Me.EnableLogFile = "N"
                 End If
+                If .Columns.Contains("AcClientSocketID") Then Me.AcClientSocketID = .Rows(0)("AcClientSocketID").ToString
+                If .Columns.Contains("AcClientSocketDescription") Then Me.AcClientSocketDescription = .Rows(0)("AcClientSocketDescription").ToString
+                If .Columns.Contains("TerminalID") Then Me.TerminalID = .Rows(0)("TerminalID").ToString
+                If .Columns.Contains("POSDatabaseInstance") Then Me.POSDatabaseInstance = .Rows(0)("POSDatabaseInstance").ToString
+                If .Columns.Contains("POSDatabaseName") Then Me.POSDatabaseName = .Rows(0)("POSDatabaseName").ToString
+                If .Columns.Contains("POSDatabaseUserName") Then Me.POSDatabaseUserName = .Rows(0)("POSDatabaseUserName").ToString
+                If .Columns.Contains("POSDatabasePassword") Then Me.POSDatabasePassword = .Rows(0)("POSDatabasePassword").ToString
+                If .Columns.Contains("POSDatabaseIsIntegratedSecurity") Then Me.POSDatabaseIsIntegratedSecurity = .Rows(0)("POSDatabaseIsIntegratedSecurity").ToString
+                If .Columns.Contains("POSDatabaseConnectionString") Then Me.POSDatabaseConnectionString = .Rows(0)("POSDatabaseConnectionString").ToString
+                If .Columns.Contains("POSDatabaseDownloadAll") Then Me.POSDatabaseDownloadAll = .Rows(0)("POSDatabaseDownloadAll").ToString
+                If .Columns.Contains("POSDatabaseAutoSync") Then Me.POSDatabaseAutoSync = .Rows(0)("POSDatabaseAutoSync").ToString
+                If .Columns.Contains("POSDatabaseAutoSyncInMinute") Then Double.TryParse(.Rows(0)("POSDatabaseAutoSyncInMinute").ToString, Globalization.NumberStyles.Float, Globalization.CultureInfo.InvariantCulture, FPOSDatabaseAutoSyncInMinute)
             End With
 
             If lDS.Tables.IndexOf("AcServerConnection") >= 0 Then
