@@ -367,6 +367,8 @@ Public Class SmartIntegration
     End Function
 
     Public Sub InitFileFormatInformation(ByVal dRow As DataRow)
+        FErrMessage.Clear()
+
         ' The match is exact and case-sensitive. Any value other than "XLS" is treated as CSV, and
         ' any action other than "IMPORT" as EXPORT.
         If dRow("FormatType").ToString.Equals("XLS") Then
@@ -406,7 +408,6 @@ Public Class SmartIntegration
 
         FFormatFileName = dRow("FormatFileName").ToString
         FFormatTemplateFileName = dRow("FormatTemplateFileName").ToString
-        FErrMessage.Clear()
 
         ' FormatSheetName is optional in the query result. A missing column gives an empty name
         ' instead of an exception.
