@@ -1130,7 +1130,7 @@ Public Class SmartIntegration_SmartSQL
             sSqlFinalAcStk.Append(sSqlAcStk.ToString)
             sSqlFinalAcStk.AppendLine(",EditBy=@CreateBy#s")
             sSqlFinalAcStk.AppendLine(",EditDate=@CreateDate#s")
-            sSqlFinalAcStk.AppendLine("Where Code=@Code#t")
+            sSqlFinalAcStk.AppendLine("Where Code=@Code#s")
         End If
         If sSqlAcStkUom.Length > 0 Then
             sSqlFinalAcStkUom.AppendLine("Update AcStkUom Set")
@@ -1207,7 +1207,7 @@ Public Class SmartIntegration_SmartSQL
                 ' Matches SystemFieldNAme exactly and case-sensitively, unlike the stock import.
                 ' DocumentNo from the file is stored as UserDocumentNo.
                 If drMap("SystemFieldNAme").ToString = "DocumentDate" Then
-                    SC.SetParameter("DocumentDate", dr(drMap("FileFieldName").ToString).Trim)
+                    SC.SetParameter("DocumentDate", dr(drMap("FileFieldName").ToString).ToString.Trim)
                 ElseIf drMap("SystemFieldNAme").ToString = "AdjustmentType" Then
                     SC.SetParameter("AdjustmentType", dr(drMap("FileFieldName").ToString).ToString.Trim)
                 ElseIf drMap("SystemFieldNAme").ToString = "Counter" Then
