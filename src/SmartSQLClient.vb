@@ -76,10 +76,12 @@ Public Class SmartSQLClient
     End Function
 
     Public Shared Sub ReInitInstance(ByVal strConnectionString As String)
+        If FInstance IsNot Nothing AndAlso FInstance.SmartSQLClientConnection IsNot Nothing Then FInstance.SmartSQLClientConnection.Dispose()
         FInstance = New SmartSQLClient(strConnectionString)
     End Sub
 
     Public Shared Sub ReInitInstance()
+        If FInstance IsNot Nothing AndAlso FInstance.SmartSQLClientConnection IsNot Nothing Then FInstance.SmartSQLClientConnection.Dispose()
         FInstance = New SmartSQLClient(SmartClientEmbeddedDB.Instance().POSDatabaseConnectionString)
     End Sub
 
@@ -177,7 +179,7 @@ Public Class SmartSQLClient
             With oSqlCmd
                 .Connection = Me.SmartSQLClientConnection
 
-                .CommandText = "Select DownCounter From SysSetting NOLOCK"
+                .CommandText = "Select DownCounter From SysSetting WITH (NOLOCK)"
                 ' With no row, ExecuteScalar gives Nothing and so does this. A NULL value (DBNull)
                 ' fails the cast.
                 GetPOSCounterDownload = CType(.ExecuteScalar, String)
