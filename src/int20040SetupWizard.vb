@@ -82,6 +82,7 @@ Public Class int20040SetupWizard
             ' Settings are written only when the login succeeds and the default-value script runs
             ' with no errors. AndAlso skips the script when login fails. If iLinxDefault.sql is
             ' absent, nothing is saved.
+            SmartConnectionLib.ResetInstance(String.Format("{2}://{0}:{1}/bin", txtAcServerIPHost.Text, txtAcServerPort.Text, txtAcServerProtocol.Text), STR_SmartIMSService)
             If PerformLogin() AndAlso RunDefaultValueScript() Then
                 'Save Server Register
                 SmartClientEmbeddedDB.Instance.WritePropertyServerRegisterDetail(STR_AcServerConnectionName, txtAcServerProtocol.Text, txtAcServerIPHost.Text, txtAcServerPort.Text)
@@ -130,7 +131,7 @@ Public Class int20040SetupWizard
             ' The password is lower-cased before encryption. tbPassword already forces lower case,
             ' and this keeps the value that way when text is set from code, as in Load. The login
             ' goes through SmartConnectionLib.Instance. In this form only RetrieveDatabaseListing
-            ' calls ResetInstance with the entered host and port.
+            ' and the Step 1 save call ResetInstance with the entered host and port.
             If SmartConnectionLib.Instance.SmartLoginService.Login(tbUserName.Text, SmartAcSecurity.Encrypt(tbPassword.Text.ToLower), cbDatabase.Text, SmartConnectionLib.Instance.SmartUserInfo) Then
                 RefreshLabelStatus("Successfully to login to i-Center Database.", True)
                 bIsSuccess = True
@@ -156,9 +157,9 @@ Public Class int20040SetupWizard
 
         If System.IO.File.Exists(strSqlFilePath) Then
             ' GO is a batch separator, not SQL. The script is cut into separate commands at every
-            ' line that begins with GO, in any case.
+            ' line that holds only GO, in any case.
             Dim regex As New System.Text.RegularExpressions.Regex( _
-                      "^GO", System.Text.RegularExpressions.RegexOptions.Multiline _
+                      "^\s*GO\s*$", System.Text.RegularExpressions.RegexOptions.Multiline _
                        Or System.Text.RegularExpressions.RegexOptions.IgnoreCase)
 
             ' Errors build up across all batches, and a failed batch does not stop the rest.

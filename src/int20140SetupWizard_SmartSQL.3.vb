@@ -124,9 +124,9 @@ Partial Public Class int20140SetupWizard_SmartSQL
         Dim strSQLFile As String = Application.StartupPath & "\iLinx_SmartSQL_Default.sql"
 
         If File.Exists(strSQLFile) Then
-            ' Splits at any line starting with "GO", in any case. GO separates batches in SQL
+            ' Splits at any line that holds only "GO", in any case. GO separates batches in SQL
             ' scripts and is not itself a SQL statement.
-            Dim r As Regex = New Regex("^GO", RegexOptions.IgnoreCase Or RegexOptions.Multiline)
+            Dim r As Regex = New Regex("^\s*GO\s*$", RegexOptions.IgnoreCase Or RegexOptions.Multiline)
             Dim sqlList() As String = r.Split(File.ReadAllText(strSQLFile))
 
             Dim errMsg As New SmartAccErrMsgList

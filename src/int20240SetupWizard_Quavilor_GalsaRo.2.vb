@@ -138,7 +138,7 @@ Partial Public Class int20240SetupWizard_Quavilor_GalsaRo
     Private Function RunDefaultValueScript() As Boolean
         Dim sFilePath As String = System.Windows.Forms.Application.StartupPath & "\zenneRa_GalsaRo_Quavilor_Default.sql"
         If System.IO.File.Exists(sFilePath) Then
-            Dim reg As System.Text.RegularExpressions.Regex = New System.Text.RegularExpressions.Regex("^GO", System.Text.RegularExpressions.RegexOptions.IgnoreCase Or System.Text.RegularExpressions.RegexOptions.Multiline)
+            Dim reg As System.Text.RegularExpressions.Regex = New System.Text.RegularExpressions.Regex("^\s*GO\s*$", System.Text.RegularExpressions.RegexOptions.IgnoreCase Or System.Text.RegularExpressions.RegexOptions.Multiline)
             Dim listCommands() As String = reg.Split(System.IO.File.ReadAllText(sFilePath))
             Dim msgError As New SmartAccErrMsgList
             For Each sCommand As String In listCommands

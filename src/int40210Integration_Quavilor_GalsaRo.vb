@@ -113,10 +113,10 @@ Public Class int40210Integration_Quavilor_GalsaRo
         Dim sDefaultSQLScriptFile As String = System.Windows.Forms.Application.StartupPath + "\zenneRa_GalsaRo_Quavilor_Default.sql"
 
         If System.IO.File.Exists(sDefaultSQLScriptFile) Then
-            ' Splits the script into batches at every line that begins with GO, in any case. Each
+            ' Splits the script into batches at every line that holds only GO, in any case. Each
             ' batch runs even after an earlier one fails, and the collected errors are checked
             ' only once all batches have run.
-            Dim FReg As Regex = New Regex("^GO", RegexOptions.IgnoreCase Or RegexOptions.Multiline)
+            Dim FReg As Regex = New Regex("^\s*GO\s*$", RegexOptions.IgnoreCase Or RegexOptions.Multiline)
             Dim FInsertSql() As String = FReg.Split(System.IO.File.ReadAllText(sDefaultSQLScriptFile))
             Dim SmartErrMsgList As New SmartAccErrMsgList
 

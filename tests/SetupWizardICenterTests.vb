@@ -125,4 +125,18 @@ Public Class SetupWizardICenterTests
         Assert.Equal(before, File.ReadAllText(SettingsFile))
     End Sub
 
+    <Fact>
+    Public Sub Save_AfterTheAddressIsCorrected_LogsInAtTheNewAddress()
+        File.WriteAllText(SettingsFile, File.ReadAllText(SettingsFile).Replace("<AcServerPort>3306<", "<AcServerPort>3307<"))
+        SmartClientEmbeddedDB.Instance.RefreshProperty()
+        CallPrivate(MainForm(), "SmartConnectionLib_ResetInstance")
+        SetupConnection(Sub(f)
+                            f.txtAcServerPort.Text = "3306"
+                            f.btnSaveStep01.PerformClick()
+                            Assert.Equal("i-Center database connection information saved.", f.lblConnectStatus.Text)
+                            Nav(f, "Cancel")
+                        End Sub)
+        Assert.Equal("3306", SmartClientEmbeddedDB.Instance.AcServerPort)
+    End Sub
+
 End Class
