@@ -131,9 +131,9 @@ Partial Public Class int20041ImportSetting
     End Sub
 
     Private Sub cboAcCompany_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboAcCompany.TextChanged
-        ' Any text other than the placeholder passes, including an empty one, which would give
+        ' Any text other than the placeholder or an empty one passes; an empty one would give
         ' identifiers such as ILINX__STOCK_INTEGRATION with nothing between the underscores.
-        If cboAcCompany.Text <> "[Please choose a company]" Or cboAcCompany.Text = "" Then
+        If cboAcCompany.Text <> "[Please choose a company]" AndAlso cboAcCompany.Text <> "" Then
             ' Login is attempted on every text change that passes the check above, before any
             ' identifier is rebuilt.
             Dim blnRet As Boolean = PerformLogin()
