@@ -385,7 +385,7 @@ Partial Public Class int20041ImportSetting
                 newTable.Columns.Remove("NUMERIC_PRECISION")
                 newTable.Columns.Remove("NUMERIC_SCALE")
 
-                FileExport.DefaultExt = "Excel File |*.xlsx"
+                FileExport.DefaultExt = "xlsx"
                 FileExport.Filter = "Excel File |*.xlsx|Excel File (xls) |*.xls"
                 FileExport.CheckPathExists = True
 

@@ -38,12 +38,12 @@ Partial Public Class int20041ImportSetting
                 ' single filter entry keeps the dialog to that one type.
                 If fileNameExt = "xls" Then
 
-                    sfdSampleExport.DefaultExt = "Excel File |*.xls"
+                    sfdSampleExport.DefaultExt = "xls"
                     sfdSampleExport.Filter = "Excel File |*.xls"
 
                 ElseIf fileNameExt = "xlsx" Then
 
-                    sfdSampleExport.DefaultExt = "Excel File |*.xlsx"
+                    sfdSampleExport.DefaultExt = "xlsx"
                     sfdSampleExport.Filter = "Excel File |*.xlsx"
 
                 Else
@@ -146,12 +146,12 @@ Partial Public Class int20041ImportSetting
 
                 If fileNameExt = "xls" Then
 
-                    sfdSampleExport.DefaultExt = "Excel File |*.xls"
+                    sfdSampleExport.DefaultExt = "xls"
                     sfdSampleExport.Filter = "Excel File |*.xls"
 
                 ElseIf fileNameExt = "xlsx" Then
 
-                    sfdSampleExport.DefaultExt = "Excel File |*.xlsx"
+                    sfdSampleExport.DefaultExt = "xlsx"
                     sfdSampleExport.Filter = "Excel File |*.xlsx"
 
                 Else
@@ -232,12 +232,12 @@ Partial Public Class int20041ImportSetting
 
                 If fileNameExt = "xls" Then
 
-                    sfdSampleExport.DefaultExt = "Excel File |*.xls"
+                    sfdSampleExport.DefaultExt = "xls"
                     sfdSampleExport.Filter = "Excel File |*.xls"
 
                 ElseIf fileNameExt = "xlsx" Then
 
-                    sfdSampleExport.DefaultExt = "Excel File |*.xlsx"
+                    sfdSampleExport.DefaultExt = "xlsx"
                     sfdSampleExport.Filter = "Excel File |*.xlsx"
 
                 Else
@@ -316,12 +316,12 @@ Partial Public Class int20041ImportSetting
 
                 If fileNameExt = "xls" Then
 
-                    sfdSampleExport.DefaultExt = "Excel File |*.xls"
+                    sfdSampleExport.DefaultExt = "xls"
                     sfdSampleExport.Filter = "Excel File |*.xls"
 
                 ElseIf fileNameExt = "xlsx" Then
 
-                    sfdSampleExport.DefaultExt = "Excel File |*.xlsx"
+                    sfdSampleExport.DefaultExt = "xlsx"
                     sfdSampleExport.Filter = "Excel File |*.xlsx"
 
                 Else
@@ -400,12 +400,12 @@ Partial Public Class int20041ImportSetting
 
                 If fileNameExt = "xls" Then
 
-                    sfdSampleExport.DefaultExt = "Excel File |*.xls"
+                    sfdSampleExport.DefaultExt = "xls"
                     sfdSampleExport.Filter = "Excel File |*.xls"
 
                 ElseIf fileNameExt = "xlsx" Then
 
-                    sfdSampleExport.DefaultExt = "Excel File |*.xlsx"
+                    sfdSampleExport.DefaultExt = "xlsx"
                     sfdSampleExport.Filter = "Excel File |*.xlsx"
 
                 Else
@@ -484,12 +484,12 @@ Partial Public Class int20041ImportSetting
 
                 If fileNameExt = "xls" Then
 
-                    sfdSampleExport.DefaultExt = "Excel File |*.xls"
+                    sfdSampleExport.DefaultExt = "xls"
                     sfdSampleExport.Filter = "Excel File |*.xls"
 
                 ElseIf fileNameExt = "xlsx" Then
 
-                    sfdSampleExport.DefaultExt = "Excel File |*.xlsx"
+                    sfdSampleExport.DefaultExt = "xlsx"
                     sfdSampleExport.Filter = "Excel File |*.xlsx"
 
                 Else
@@ -568,12 +568,12 @@ Partial Public Class int20041ImportSetting
 
                 If fileNameExt = "xls" Then
 
-                    sfdSampleExport.DefaultExt = "Excel File |*.xls"
+                    sfdSampleExport.DefaultExt = "xls"
                     sfdSampleExport.Filter = "Excel File |*.xls"
 
                 ElseIf fileNameExt = "xlsx" Then
 
-                    sfdSampleExport.DefaultExt = "Excel File |*.xlsx"
+                    sfdSampleExport.DefaultExt = "xlsx"
                     sfdSampleExport.Filter = "Excel File |*.xlsx"
 
                 Else
@@ -652,12 +652,12 @@ Partial Public Class int20041ImportSetting
 
                 If fileNameExt = "xls" Then
 
-                    sfdSampleExport.DefaultExt = "Excel File |*.xls"
+                    sfdSampleExport.DefaultExt = "xls"
                     sfdSampleExport.Filter = "Excel File |*.xls"
 
                 ElseIf fileNameExt = "xlsx" Then
 
-                    sfdSampleExport.DefaultExt = "Excel File |*.xlsx"
+                    sfdSampleExport.DefaultExt = "xlsx"
                     sfdSampleExport.Filter = "Excel File |*.xlsx"
 
                 Else
@@ -736,12 +736,12 @@ Partial Public Class int20041ImportSetting
 
                 If fileNameExt = "xls" Then
 
-                    sfdSampleExport.DefaultExt = "Excel File |*.xls"
+                    sfdSampleExport.DefaultExt = "xls"
                     sfdSampleExport.Filter = "Excel File |*.xls"
 
                 ElseIf fileNameExt = "xlsx" Then
 
-                    sfdSampleExport.DefaultExt = "Excel File |*.xlsx"
+                    sfdSampleExport.DefaultExt = "xlsx"
                     sfdSampleExport.Filter = "Excel File |*.xlsx"
 
                 Else

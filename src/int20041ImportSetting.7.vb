@@ -23,11 +23,11 @@ Partial Public Class int20041ImportSetting
                 ' user types in the dialog.
                 Dim fileExtension As String = GetFileNameExtension(txtImportUDGroup3FileName.Text)
                 If fileExtension = "xls" Then
-                    sfd.DefaultExt = "Excel File |*.xls"
+                    sfd.DefaultExt = "xls"
                     sfd.Filter = "Excel File |*.xls"
                 Else
                     If fileExtension = "xlsx" Then
-                        sfd.DefaultExt = "Excel File |*.xlsx"
+                        sfd.DefaultExt = "xlsx"
                         sfd.Filter = "Excel File |*.xlsx"
                     Else
                         ' Any other extension stops here, before the dialog opens.

@@ -287,10 +287,10 @@ Partial Public Class int20042ExportSetting
                 extension = GetFileNameExtension(Me.txtExportSalesMasterFile.Text)
 
                 If extension = "xls" Then
-                    sfd.DefaultExt = "Excel File |*.xls"
+                    sfd.DefaultExt = "xls"
                     sfd.Filter = "Excel File |*.xls"
                 ElseIf extension = "xlsx" Then
-                    sfd.DefaultExt = "Excel File |*.xlsx"
+                    sfd.DefaultExt = "xlsx"
                     sfd.Filter = "Excel File |*.xlsx"
                 Else
                     MessageBox.Show("Sales Master File Type is not valid, file type can only be xls or xlsx.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)

@@ -49,11 +49,11 @@ Partial Public Class int20042ExportSetting
             ' The typed file name decides the dialog filter, and only xls or xlsx is accepted. Any
             ' other extension stops here, before the dialog opens.
             If fileNameExtension = "xls" Then
-                SaveDlg.DefaultExt = "Excel File |*.xls"
+                SaveDlg.DefaultExt = "xls"
                 SaveDlg.Filter = "Excel File |*.xls"
 
             ElseIf fileNameExtension = "xlsx" Then
-                SaveDlg.DefaultExt = "Excel File |*.xlsx"
+                SaveDlg.DefaultExt = "xlsx"
                 SaveDlg.Filter = "Excel File |*.xlsx"
 
             Else
@@ -171,11 +171,11 @@ Partial Public Class int20042ExportSetting
             '@ 28 June 2012
             Dim fileNameExtension As String = GetFileNameExtension(txtExportSalesPaymentFile.Text)
             If fileNameExtension = "xls" Then
-                SaveDlg.DefaultExt = "Excel File |*.xls"
+                SaveDlg.DefaultExt = "xls"
                 SaveDlg.Filter = "Excel File |*.xls"
 
             ElseIf fileNameExtension = "xlsx" Then
-                SaveDlg.DefaultExt = "Excel File |*.xlsx"
+                SaveDlg.DefaultExt = "xlsx"
                 SaveDlg.Filter = "Excel File |*.xlsx"
 
             Else
@@ -301,7 +301,7 @@ Partial Public Class int20042ExportSetting
                 dtTemplate.Columns.Remove("NUMERIC_PRECISION")
                 dtTemplate.Columns.Remove("NUMERIC_SCALE")
 
-                SaveDlg.DefaultExt = "Excel File |*.xlsx"
+                SaveDlg.DefaultExt = "xlsx"
                 ' Schema files may be saved as xlsx or xls, whatever type the matching export file
                 ' uses.
                 SaveDlg.Filter = "Excel File |*.xlsx|Excel File (xls) |*.xls"
