@@ -429,7 +429,7 @@ Partial Public Class int20041ImportSetting
                     End If
 
                     DoExportTemplate(newTable, FileExport.FileName)
-                    MessageBox.Show("File Exported.", "Export Schema", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    If IO.File.Exists(FileExport.FileName) Then MessageBox.Show("File Exported.", "Export Schema", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 End If
             End Using
 

@@ -115,7 +115,7 @@ Partial Public Class int20041ImportSetting
                         ' Using.
                         DoExportTemplate(dtExport, sfdSampleExport.FileName)
 
-                        MessageBox.Show("File Exported.", "Export Sample", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                        If File.Exists(sfdSampleExport.FileName) Then MessageBox.Show("File Exported.", "Export Sample", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
                     End Using
 
@@ -201,7 +201,7 @@ Partial Public Class int20041ImportSetting
 
                         DoExportTemplate(dtExport, sfdSampleExport.FileName)
 
-                        MessageBox.Show("File Exported.", "Export Sample", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                        If File.Exists(sfdSampleExport.FileName) Then MessageBox.Show("File Exported.", "Export Sample", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
                     End Using
 
@@ -285,7 +285,7 @@ Partial Public Class int20041ImportSetting
 
                         DoExportTemplate(dtExport, sfdSampleExport.FileName)
 
-                        MessageBox.Show("File Exported.", "Export Sample", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                        If File.Exists(sfdSampleExport.FileName) Then MessageBox.Show("File Exported.", "Export Sample", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
                     End Using
 
@@ -369,7 +369,7 @@ Partial Public Class int20041ImportSetting
 
                         DoExportTemplate(dtExport, sfdSampleExport.FileName)
 
-                        MessageBox.Show("File Exported.", "Export Sample", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                        If File.Exists(sfdSampleExport.FileName) Then MessageBox.Show("File Exported.", "Export Sample", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
                     End Using
 
@@ -453,7 +453,7 @@ Partial Public Class int20041ImportSetting
 
                         DoExportTemplate(dtExport, sfdSampleExport.FileName)
 
-                        MessageBox.Show("File Exported.", "Export Sample", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                        If File.Exists(sfdSampleExport.FileName) Then MessageBox.Show("File Exported.", "Export Sample", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
                     End Using
 
@@ -537,7 +537,7 @@ Partial Public Class int20041ImportSetting
 
                         DoExportTemplate(dtExport, sfdSampleExport.FileName)
 
-                        MessageBox.Show("File Exported.", "Export Sample", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                        If File.Exists(sfdSampleExport.FileName) Then MessageBox.Show("File Exported.", "Export Sample", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
                     End Using
 
@@ -621,7 +621,7 @@ Partial Public Class int20041ImportSetting
 
                         DoExportTemplate(dtExport, sfdSampleExport.FileName)
 
-                        MessageBox.Show("File Exported.", "Export Sample", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                        If File.Exists(sfdSampleExport.FileName) Then MessageBox.Show("File Exported.", "Export Sample", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
                     End Using
 
@@ -705,7 +705,7 @@ Partial Public Class int20041ImportSetting
 
                         DoExportTemplate(dtExport, sfdSampleExport.FileName)
 
-                        MessageBox.Show("File Exported.", "Export Sample", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                        If File.Exists(sfdSampleExport.FileName) Then MessageBox.Show("File Exported.", "Export Sample", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
                     End Using
 
@@ -789,7 +789,7 @@ Partial Public Class int20041ImportSetting
 
                         DoExportTemplate(dtExport, sfdSampleExport.FileName)
 
-                        MessageBox.Show("File Exported.", "Export Sample", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                        If File.Exists(sfdSampleExport.FileName) Then MessageBox.Show("File Exported.", "Export Sample", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
                     End Using
 

@@ -61,7 +61,11 @@ Partial Public Class int20041ImportSetting
                             End If
                         Next
                         DoExportTemplate(dt, sfd.FileName)
-                        MessageBox.Show("File Exported.", "Export Sample", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                        ' Any existing file was deleted above, so the file only exists here if the
+                        ' report run wrote it.
+                        If File.Exists(sfd.FileName) Then
+                            MessageBox.Show("File Exported.", "Export Sample", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                        End If
                     End Using
                 End If
             End Using

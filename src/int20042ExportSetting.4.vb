@@ -112,7 +112,7 @@ Partial Public Class int20042ExportSetting
                     End If
                     SmartWaitProgress.Instance.ProgressHide()
 
-                    MessageBox.Show("File Exported.", "Export Sample", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    If File.Exists(SaveDlg.FileName) Then MessageBox.Show("File Exported.", "Export Sample", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 End If
 
             End If
@@ -218,7 +218,7 @@ Partial Public Class int20042ExportSetting
                     End If
                     SmartWaitProgress.Instance.ProgressHide()
 
-                    MessageBox.Show("File Exported.", "Export Sample", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    If File.Exists(SaveDlg.FileName) Then MessageBox.Show("File Exported.", "Export Sample", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 End If
 
             End If
@@ -331,7 +331,7 @@ Partial Public Class int20042ExportSetting
                     End If
 
                     DoExportSample(dtTemplate, SaveDlg.FileName)
-                    MessageBox.Show("File Exported.", "Export Schema", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    If File.Exists(SaveDlg.FileName) Then MessageBox.Show("File Exported.", "Export Schema", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 End If
             End Using
 
