@@ -344,7 +344,9 @@ Partial Public Class int20042ExportSetting
                         End If
 
                         SmartWaitProgress.Instance.ProgressHide()
-                        MessageBox.Show("File Exported.", "Export Sample", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                        ' Any existing file was deleted above, so the file only exists here if the
+                        ' report run wrote it.
+                        If IO.File.Exists(sfd.FileName) Then MessageBox.Show("File Exported.", "Export Sample", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
                     End If
                 End If
@@ -370,9 +372,8 @@ Partial Public Class int20042ExportSetting
     End Sub
 
     Private Sub cboAcCompany_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboAcCompany.TextChanged
-        ' An empty text already differs from the prompt text, so this runs for every value except
-        ' the prompt.
-        If cboAcCompany.Text <> "[Please choose a company]" Or cboAcCompany.Text = "" Then
+        ' This runs for every value except the prompt and an empty text.
+        If cboAcCompany.Text <> "[Please choose a company]" And cboAcCompany.Text <> "" Then
 
             If PerformLogin() Then
                 ' The IDs are built from the company and enum names. For company "ABC" the profile
