@@ -330,11 +330,16 @@ Partial Public Class int20042ExportSetting
                         ' OverwritePrompt defaults to True, so the user has already confirmed
                         ' replacing the file. The old file is removed before the report writes the
                         ' new one.
+                        Try
                         If sfd.OverwritePrompt Then
                             If IO.File.Exists(sfd.FileName) = True Then
                                 IO.File.Delete(sfd.FileName)
                             End If
                         End If
+                        Catch
+                            SmartWaitProgress.Instance.ProgressHide()
+                            Throw
+                        End Try
 
                         DoExportSample(dtSource, sfd.FileName)
 

@@ -97,6 +97,7 @@ Partial Public Class int20042ExportSetting
                     ' OverwritePrompt is never set false here, so this is always true. The user
                     ' has already confirmed the overwrite in the dialog, and the old file is
                     ' removed so the export starts from a fresh file.
+                    Try
                     If SaveDlg.OverwritePrompt Then
                         If File.Exists(SaveDlg.FileName) Then
                             File.Delete(SaveDlg.FileName)
@@ -110,6 +111,10 @@ Partial Public Class int20042ExportSetting
                     If Not txtSalesDetailSheetName.Text = String.Empty Then
                         DoRenameSheetName(SaveDlg.FileName, FileNameFormat(txtSalesDetailSheetName.Text))
                     End If
+                    Catch
+                        SmartWaitProgress.Instance.ProgressHide()
+                        Throw
+                    End Try
                     SmartWaitProgress.Instance.ProgressHide()
 
                     If File.Exists(SaveDlg.FileName) Then MessageBox.Show("File Exported.", "Export Sample", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -206,6 +211,7 @@ Partial Public Class int20042ExportSetting
                         Exit Sub
                     End If
 
+                    Try
                     If SaveDlg.OverwritePrompt Then
                         If File.Exists(SaveDlg.FileName) Then
                             File.Delete(SaveDlg.FileName)
@@ -216,6 +222,10 @@ Partial Public Class int20042ExportSetting
                     If Not txtSalesPaymentSheetName.Text = String.Empty Then
                         DoRenameSheetName(SaveDlg.FileName, FileNameFormat(txtSalesPaymentSheetName.Text))
                     End If
+                    Catch
+                        SmartWaitProgress.Instance.ProgressHide()
+                        Throw
+                    End Try
                     SmartWaitProgress.Instance.ProgressHide()
 
                     If File.Exists(SaveDlg.FileName) Then MessageBox.Show("File Exported.", "Export Sample", MessageBoxButtons.OK, MessageBoxIcon.Information)
