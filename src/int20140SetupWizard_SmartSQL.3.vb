@@ -62,10 +62,12 @@ Partial Public Class int20140SetupWizard_SmartSQL
 
                 End Using
 
+            Catch ex As Exception
+                MessageBox.Show(ex.Message, "Retrieve Database", MessageBoxButtons.OK, MessageBoxIcon.Error)
+
             Finally
                 ' Runs on success and on failure, so the combo falls back to the stored database
-                ' name. There is no Catch, so a connection error still reaches the caller after
-                ' this reset.
+                ' name. A connection error is shown to the user by the Catch above.
                 cboDatabaseName.EditValue = SmartClientEmbeddedDB.Instance.DatabaseName_SmartSQL
 
             End Try

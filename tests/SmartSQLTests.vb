@@ -37,6 +37,20 @@ Public Class SmartSQLTests
     End Sub
 
     <Fact>
+    Public Sub Wizard_DatabaseListButton_ShowsWhyAServerCannotBeReached()
+        ResetSettings(int00000.Product_SmartSQL)
+        Using f As New int20140SetupWizard_SmartSQL, w As New DialogWatcher
+            f.Show()
+            Application.DoEvents()
+            f.cboInstanceName.Text = "127.0.0.1,1"
+            f.wzMain.SelectedPage = f.WizardPage1
+            Dim controls = Function(c As Control) c.Controls.Cast(Of Control)()
+            controls(f.cboDatabaseName).SelectMany(controls).OfType(Of Button)().Single().PerformClick()
+            Assert.StartsWith("Retrieve Database: ", w.AllText)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub StockRun_ReadsTheFileAndStopsAtTheDatabaseWithTheErrorLogged()
         ' Settings as the wizard saves them: connection and type in the .dat, paths as read from AcILinxIntegration.
         ' The connection string leaves out the wizard's "Asynchronous Processing", which Mono's client refuses
