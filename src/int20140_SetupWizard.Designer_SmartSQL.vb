@@ -211,7 +211,7 @@ Partial Class int20140SetupWizard_SmartSQL
         Me.txtPassword.Properties.AppearanceReadOnly.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.[Default]
         Me.txtPassword.Properties.AppearanceReadOnly.TextOptions.WordWrap = DevExpress.Utils.WordWrap.[Default]
         Me.txtPassword.Properties.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.[Default]
-        Me.txtPassword.Properties.CharacterCasing = System.Windows.Forms.CharacterCasing.Lower
+        Me.txtPassword.Properties.CharacterCasing = System.Windows.Forms.CharacterCasing.Normal
         Me.txtPassword.Properties.EditValueChangedFiringMode = DevExpress.XtraEditors.Controls.EditValueChangedFiringMode.Default
         Me.txtPassword.Properties.ExportMode = DevExpress.XtraEditors.Repository.ExportMode.[Default]
         Me.txtPassword.Properties.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Skin
