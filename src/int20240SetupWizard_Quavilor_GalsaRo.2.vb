@@ -49,8 +49,9 @@ Partial Public Class int20240SetupWizard_Quavilor_GalsaRo
             'Step 2 Settings
             cboCompanyID.Text = SmartClientEmbeddedDB.Instance().QuavilorAcCompanyID_GalsaRo
             txtCustomerCode.Text = SmartClientEmbeddedDB.Instance().QuavilorCustomerCode_GalsaRo
-            dtIntegrationStartDate.DateTime = DateTime.Parse(SmartClientEmbeddedDB.Instance().QuavilorIntegrationStartDate_GalsaRo)
-            dtIntegrationDocumentDate.DateTime = DateTime.Parse(SmartClientEmbeddedDB.Instance().QuavilorIntegrationDocumentDate_GalsaRo)
+            Dim dtValue As DateTime
+            If DateTime.TryParse(SmartClientEmbeddedDB.Instance().QuavilorIntegrationStartDate_GalsaRo, dtValue) Then dtIntegrationStartDate.DateTime = dtValue
+            If DateTime.TryParse(SmartClientEmbeddedDB.Instance().QuavilorIntegrationDocumentDate_GalsaRo, dtValue) Then dtIntegrationDocumentDate.DateTime = dtValue
             txtExportFilePath.Text = SmartClientEmbeddedDB.Instance().QuavilorExportFilePath_GalsaRo
         Catch ex As Exception
 

@@ -98,6 +98,19 @@ Public Class GalsaRoTests
     End Sub
 
     <Fact>
+    Public Sub Wizard_WithNoDatesSaved_StillShowsTheOtherSettings()
+        ResetSettings(int00000.Product_Galsaro)
+        Dim folder = NewExportFolder()
+        SmartClientEmbeddedDB.Instance.WritePropertyQuavilor_GalsaRo("GR01", "CUST-E", "", "", folder)
+        SmartClientEmbeddedDB.Instance.RefreshProperty()
+        Using f As New int20240SetupWizard_Quavilor_GalsaRo
+            f.Show()
+            Application.DoEvents()
+            Assert.Equal(folder, f.txtExportFilePath.Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Run_WritesSalesAndInventoryFilesAndLogsThemOnTheServer()
         Dim code = "R" & DateTime.Now.ToString("HHmmssfff")
         Dim folder = NewExportFolder()
