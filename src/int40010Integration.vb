@@ -50,7 +50,7 @@ Public Class int40010Integration
             ' The work runs on the UI thread, and DoEvents lets the progress bars repaint.
             Application.DoEvents()
             Dim fir As AcFileIntegrateMLog = FSmartIntegration.ProcessMasterLog
-            fir.AcFileIntegrateMLogID = String.Format("{0}:{1:yyyy-MM-dd hh:mm:ss}", efr("AcFileIntegrateMID").ToString, Now)
+            fir.AcFileIntegrateMLogID = String.Format("{0}:{1:yyyy-MM-dd HH:mm:ss}", efr("AcFileIntegrateMID").ToString, Now)
             fir.AcFileIntegrateMID = efr("AcFileIntegrateMID").ToString
             fir.ProcessDate = Today.Date
             fir.ProcessStartTime = Now
@@ -259,6 +259,18 @@ Public Class int40010Integration
 
         Catch ex As Exception
             FSmartIntegration.ErrMessage.Add(ex.ToString)
+            SmartFileLogger.Instance().WriteToLog("Export", ex.ToString)
+            Dim dlog As New AcFileIntegrateDLog
+            With dlog
+                .AcFileIntegrateMLogID = FSmartIntegration.ProcessMasterLog.AcFileIntegrateMLogID
+                .AcFileIntegrateDLogID = System.Guid.NewGuid.ToString
+                .AcFileFormatMID = FSmartIntegration.AcFileFormatMID
+                .ProcessedFileName = ""
+                .RecordPresented = "0"
+                .RecordProcessed = "0"
+                .RecordLogList.AppendLine(ex.ToString)
+                .UpdateCurrentLogToDatabase()
+            End With
         End Try
 
     End Sub
