@@ -21,7 +21,12 @@ Public Class int40110Integration_SmartSQL
     End Sub
 
     Private Sub btnStartProcess_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStartProcess.Click
-        Call StartProcess()
+        btnStartProcess.Enabled = False
+        Try
+            Call StartProcess()
+        Finally
+            btnStartProcess.Enabled = True
+        End Try
     End Sub
 
     ''' <summary>

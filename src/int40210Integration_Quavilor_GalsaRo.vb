@@ -25,7 +25,12 @@ Public Class int40210Integration_Quavilor_GalsaRo
     End Sub
 
     Private Sub btnStartProcess_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStartProcess.Click
-        Call StartProcess()
+        btnStartProcess.Enabled = False
+        Try
+            Call StartProcess()
+        Finally
+            btnStartProcess.Enabled = True
+        End Try
     End Sub
 
     ''' <summary>
@@ -53,9 +58,8 @@ Public Class int40210Integration_Quavilor_GalsaRo
                     ExportSalesInformation()
 
                     ' Only failures that were appended to FErrorLog stop the inventory export
-                    ' here: a sales exception, an existing file, or errors from the sales
-                    ' procedure. A failed log insert alone is not appended, so inventory still
-                    ' runs after it.
+                    ' here: a sales exception, an existing file, errors from the sales
+                    ' procedure, or a failed log insert.
                     If FErrorLog.Length = 0 Then
                         'Export Inventory
                         pbarControlMain.Position = 2
@@ -231,15 +235,15 @@ Public Class int40210Integration_Quavilor_GalsaRo
                     End If
                 Next
 
-                ' The file is written before the query's error list is checked. After a procedure
-                ' error the file still exists, but no log row is inserted.
-                System.IO.File.WriteAllText(sExportFilePath, fileData.ToString)
-
+                ' The file is written only after the query's error list is checked. After a
+                ' procedure error no file is written and no log row is inserted.
                 If FSmartErrList.Count > 0 Then
                     Call Display_Label_Status("Error Encountered at ExportSalesInformation()!", True)
                     FErrorLog.AppendLine("Error Encountered at ExportSalesInformation()!" + vbNewLine + FSmartErrList.Text)
                     SmartFileLogger.Instance.WriteToLog("Error Encountered at ExportSalesInformation()!", "Integration Process Screen")
                 Else
+                    System.IO.File.WriteAllText(sExportFilePath, fileData.ToString)
+
                     Dim sbLogSQL As New System.Text.StringBuilder
                     sbLogSQL.Append("Insert Into [AcZenneRaQuavilorIntegrationLog](AcCompanyID,QuavilorCustomerCode,IntegrationType,LastRunningDate,FileName)")
                     sbLogSQL.Append("VAlues(@AcCompanyID#s,@QuavilorCustomerCode#s,@IntegrationType#s,@LastRunningDate#s,@FileName#s)")
@@ -252,6 +256,9 @@ Public Class int40210Integration_Quavilor_GalsaRo
                     cmd.ExecuteNonQueryCommand(FSmartErrList)
 
                     If FSmartErrList.Count > 0 Then
+                        Call Display_Label_Status("Error Encountered at ExportSalesInformation()!", True)
+                        FErrorLog.AppendLine("Error Encountered at ExportSalesInformation()!" + vbNewLine + FSmartErrList.Text)
+                        SmartFileLogger.Instance.WriteToLog("Error Encountered at ExportSalesInformation()!" + FSmartErrList.Text, "Integration Process Screen")
                     Else
                         Call Display_Label_Status("Export Sales Information Completed.", False)
                     End If
@@ -348,6 +355,9 @@ Public Class int40210Integration_Quavilor_GalsaRo
                     cmd.ExecuteNonQueryCommand(FSmartErrList)
 
                     If FSmartErrList.Count > 0 Then
+                        Call Display_Label_Status("Error Encountered at ExportInventoryInformation()!", True)
+                        FErrorLog.AppendLine("Error Encountered at ExportInventoryInformation()!" + vbNewLine + FSmartErrList.Text)
+                        SmartFileLogger.Instance.WriteToLog("Error Encountered at ExportInventoryInformation()!" + FSmartErrList.Text, "Integration Process Screen")
                     Else
                         Call Display_Label_Status("Export Inventory Information Completed.", False)
                     End If
