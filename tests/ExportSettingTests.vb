@@ -1,6 +1,6 @@
 Imports System.Linq
 
-''' <summary>Job 9: the Export File Setting screen, against the stand-in server.</summary>
+''' <summary>The Export File Setting screen, against the stand-in server.</summary>
 <Collection("Program")>
 Public Class ExportSettingTests
     Implements IDisposable

@@ -2,7 +2,7 @@ Imports System.Linq
 Imports SmartAccLibrary.SmartAcc.Security
 Imports MySqlConnector
 
-''' <summary>Job 7 for GalsaRo (setup wizard) and job 10 for GalsaRo (the sales and inventory run behind the licence gate).</summary>
+''' <summary>GalsaRo: the setup wizard, and the sales and inventory run behind the licence gate.</summary>
 <Collection("Program")>
 Public Class GalsaRoTests
     Implements IDisposable

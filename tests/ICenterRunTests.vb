@@ -3,7 +3,7 @@ Imports NPOI.SS.UserModel
 Imports NPOI.XSSF.UserModel
 Imports SmartAccLibrary.SmartAcc.Security
 
-''' <summary>Job 10 for i-Center: the file integration run behind the licence gate, and the auto-login timer.</summary>
+''' <summary>i-Center: the file integration run behind the licence gate, and the auto-login timer.</summary>
 <Collection("Program")>
 Public Class ICenterRunTests
 

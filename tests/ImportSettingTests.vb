@@ -1,6 +1,6 @@
 Imports System.Linq
 
-''' <summary>Job 8: the Import File Setting screen, against the stand-in server.</summary>
+''' <summary>The Import File Setting screen, against the stand-in server.</summary>
 <Collection("Program")>
 Public Class ImportSettingTests
     Implements IDisposable

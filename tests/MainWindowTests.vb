@@ -1,6 +1,6 @@
 Imports System.Threading
 
-''' <summary>Jobs 1 to 6: the main window's start, tray and licence jobs.</summary>
+''' <summary>The main window's start, tray and licence jobs.</summary>
 <Collection("Program")>
 Public Class MainWindowTests
 

@@ -1,7 +1,7 @@
 Imports System.Linq
 Imports MySqlConnector
 
-''' <summary>Job 7 for i-Center: the setup wizard int20040SetupWizard against the stand-in server.</summary>
+''' <summary>i-Center: the setup wizard int20040SetupWizard against the stand-in server.</summary>
 <Collection("Program")>
 Public Class SetupWizardICenterTests
     Implements IDisposable

@@ -2,7 +2,7 @@ Imports NPOI.SS.UserModel
 Imports NPOI.XSSF.UserModel
 
 ''' <summary>
-''' Jobs 7 and 10 for SmartSQL: its setup wizard, its stock run and its sales file. SQL Server has no stand-in, so
+''' SmartSQL: its setup wizard, its stock run and its sales file. SQL Server has no stand-in, so
 ''' the wizard and the runs stop where the program reaches the database.
 ''' </summary>
 <Collection("Program")>
