@@ -4,7 +4,7 @@ Partial Public Class int00010LicenseInformation
     ''' <summary>
     ''' The designer leaves this form empty, so the info control is added here at load.
     ''' </summary>
-    Private Sub svr00010LicenseInformation_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub int00010LicenseInformation_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim ctrl As SmartCoverInfo
         ctrl = New SmartCoverInfo
         ctrl.Dock = DockStyle.Fill

@@ -45,7 +45,7 @@ Public Class int20040SetupWizard
     Private servers As System.Data.Sql.SqlDataSourceEnumerator = System.Data.Sql.SqlDataSourceEnumerator.Instance
     Private tableServers As New DataTable
 
-    Private Sub cli20040SetupWizard_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub int20040SetupWizard_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         txtAcServerProtocol.EditValue = SmartClientEmbeddedDB.Instance.AcServerProtocol
         txtAcServerIPHost.Text = SmartClientEmbeddedDB.Instance.AcServerIPHost
         txtAcServerPort.Text = SmartClientEmbeddedDB.Instance.AcServerPort

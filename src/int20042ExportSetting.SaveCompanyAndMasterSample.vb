@@ -359,7 +359,7 @@ Partial Public Class int20042ExportSetting
         End If
     End Sub
 
-    Private Sub txtImportPath_ButtonClick(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles txtExportPath.ButtonClick
+    Private Sub txtExportPath_ButtonClick(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles txtExportPath.ButtonClick
         Using fbd As New FolderBrowserDialog
             fbd.ShowDialog()
 

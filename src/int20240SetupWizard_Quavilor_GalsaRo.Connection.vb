@@ -37,7 +37,7 @@ Partial Public Class int20240SetupWizard_Quavilor_GalsaRo
         End Set
     End Property
 
-    Private Sub cli20040SetupWizard_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub int20240SetupWizard_Quavilor_GalsaRo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             txtAcServerProtocol.EditValue = SmartClientEmbeddedDB.Instance().AcServerProtocol
             txtAcServerIPHost.Text = SmartClientEmbeddedDB.Instance().AcServerIPHost
