@@ -639,7 +639,7 @@ Public Class SmartIntegration
                         ' with no matching header stops the whole run through the outer Catch,
                         ' while a failing command only rejects its own row. Empty cells arrive as
                         ' DBNull and are sent as empty strings, not nulls.
-                        cmd.SetParameter(drFileFormatFieldList("FileFieldColumn").ToString, Trim(drProcessing(drFileFormatFieldList("FileFieldColumn").ToString).ToString).ToString, True)
+                        cmd.SetParameter(drFileFormatFieldList("FileFieldColumn").ToString, Trim(drProcessing(drFileFormatFieldList("FileFieldColumn").ToString).ToString), True)
                     Next
 
                     Try
