@@ -110,9 +110,8 @@ Partial Public Class int20041ImportSetting
 
                         Next
 
-                        ' The success message appears only after DoExportTemplate returns. If that
-                        ' call throws, the message is skipped and dtExport is still disposed by
-                        ' Using.
+                        ' DoExportTemplate shows its own error. Any existing file was deleted above,
+                        ' so the success message appears only when the report run wrote the file.
                         DoExportTemplate(dtExport, sfdSampleExport.FileName)
 
                         If File.Exists(sfdSampleExport.FileName) Then MessageBox.Show("File Exported.", "Export Sample", MessageBoxButtons.OK, MessageBoxIcon.Information)

@@ -346,8 +346,8 @@ Partial Public Class int20042ExportSetting
             End Using
 
         Catch ex As Exception
-            ' ex.ToString includes the stack trace, not just the message. Only this schema export
-            ' catches errors; the sample exports have no handler of their own.
+            ' ex.ToString includes the stack trace, not just the message. The sample exports only
+            ' hide their wait form on an error and pass it on.
             MessageBox.Show("Error exporting table schema, please retry." & vbNewLine & ex.ToString, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
