@@ -1,4 +1,5 @@
 Imports Smart.SmartAccLicDBClient
+Imports System.Security.Cryptography
 
 Public Class SmartClientEmbeddedDB
     Private Shared FInstance As SmartClientEmbeddedDB
@@ -544,6 +545,20 @@ Public Class SmartClientEmbeddedDB
         End If
         Return FInstance
     End Function
+
+    ' Passwords and connection strings are stored encrypted for the Windows user (DPAPI). A value
+    ' that does not decrypt was stored in plain text before, and is read as it is.
+    Private Shared Function ProtectText(ByVal strText As String) As String
+        Return Convert.ToBase64String(ProtectedData.Protect(System.Text.Encoding.UTF8.GetBytes(strText), Nothing, DataProtectionScope.CurrentUser))
+    End Function
+
+    Private Shared Function UnprotectText(ByVal strText As String) As String
+        Try
+            Return System.Text.Encoding.UTF8.GetString(ProtectedData.Unprotect(Convert.FromBase64String(strText), Nothing, DataProtectionScope.CurrentUser))
+        Catch ex As Exception
+            Return strText
+        End Try
+    End Function
 #End Region
 
 #Region "Shared Procedure"
@@ -557,7 +572,7 @@ Public Class SmartClientEmbeddedDB
                 Me.LastAcServerConnectionName = .Rows(0)("LastAcServerConnectionName").ToString
                 Me.IsRememberLastLogin = .Rows(0)("RememberLastLogin").ToString.Equals("Y")
                 Me.LastUserName = .Rows(0)("LastUserName").ToString
-                Me.LastPassword = .Rows(0)("LastPassword").ToString
+                Me.LastPassword = UnprotectText(.Rows(0)("LastPassword").ToString)
                 Me.LastDatabaseName = .Rows(0)("LastDatabaseName").ToString
                 If .Columns("EnableLogFile") IsNot Nothing Then
                     Me.EnableLogFile = .Rows(0)("EnableLogFile").ToString
@@ -570,9 +585,9 @@ Public Class SmartClientEmbeddedDB
                 If .Columns.Contains("POSDatabaseInstance") Then Me.POSDatabaseInstance = .Rows(0)("POSDatabaseInstance").ToString
                 If .Columns.Contains("POSDatabaseName") Then Me.POSDatabaseName = .Rows(0)("POSDatabaseName").ToString
                 If .Columns.Contains("POSDatabaseUserName") Then Me.POSDatabaseUserName = .Rows(0)("POSDatabaseUserName").ToString
-                If .Columns.Contains("POSDatabasePassword") Then Me.POSDatabasePassword = .Rows(0)("POSDatabasePassword").ToString
+                If .Columns.Contains("POSDatabasePassword") Then Me.POSDatabasePassword = UnprotectText(.Rows(0)("POSDatabasePassword").ToString)
                 If .Columns.Contains("POSDatabaseIsIntegratedSecurity") Then Me.POSDatabaseIsIntegratedSecurity = .Rows(0)("POSDatabaseIsIntegratedSecurity").ToString
-                If .Columns.Contains("POSDatabaseConnectionString") Then Me.POSDatabaseConnectionString = .Rows(0)("POSDatabaseConnectionString").ToString
+                If .Columns.Contains("POSDatabaseConnectionString") Then Me.POSDatabaseConnectionString = UnprotectText(.Rows(0)("POSDatabaseConnectionString").ToString)
                 If .Columns.Contains("POSDatabaseDownloadAll") Then Me.POSDatabaseDownloadAll = .Rows(0)("POSDatabaseDownloadAll").ToString
                 If .Columns.Contains("POSDatabaseAutoSync") Then Me.POSDatabaseAutoSync = .Rows(0)("POSDatabaseAutoSync").ToString
                 If .Columns.Contains("POSDatabaseAutoSyncInMinute") Then Double.TryParse(.Rows(0)("POSDatabaseAutoSyncInMinute").ToString, Globalization.NumberStyles.Float, Globalization.CultureInfo.InvariantCulture, FPOSDatabaseAutoSyncInMinute)
@@ -613,9 +628,9 @@ Public Class SmartClientEmbeddedDB
                         FDatabaseInstance_SmartSQL = .Rows(0).Item("DatabaseInstance").ToString
                         FDatabaseName_SmartSQL = .Rows(0).Item("DatabaseName").ToString
                         FDatabaseUserName_SmartSQL = .Rows(0).Item("DatabaseUserName").ToString
-                        FDatabasePassword_SmartSQL = .Rows(0).Item("DatabasePassword").ToString
+                        FDatabasePassword_SmartSQL = UnprotectText(.Rows(0).Item("DatabasePassword").ToString)
                         FDatabaseIsIntegratedSecurity_SmartSQL = .Rows(0).Item("DatabaseIsIntegratedSecurity").ToString
-                        FDatabaseConnectionString_SmartSQL = .Rows(0).Item("DatabaseConnectionString").ToString
+                        FDatabaseConnectionString_SmartSQL = UnprotectText(.Rows(0).Item("DatabaseConnectionString").ToString)
                     End With
                 End If
                 If lDS.Tables.IndexOf("AcIntegrationType_SmartSQL") >= 0 Then
@@ -727,7 +742,7 @@ Public Class SmartClientEmbeddedDB
                 .Rows(0).Item("LastDatabaseName") = strLastDatabaseName
                 .Rows(0).Item("RememberLastLogin") = "Y"
                 .Rows(0).Item("LastUserName") = strUserName
-                .Rows(0).Item("LastPassword") = strPassword
+                .Rows(0).Item("LastPassword") = ProtectText(strPassword)
                 If .Columns("EnableLogFile") IsNot Nothing Then
                     .Rows(0).Item("EnableLogFile") = strEnableLogFile
                 Else
@@ -812,9 +827,9 @@ Public Class SmartClientEmbeddedDB
                 .Rows(0).Item("POSDatabaseInstance") = strDatabaseInstanceName
                 .Rows(0).Item("POSDatabaseName") = strDatabaseName
                 .Rows(0).Item("POSDatabaseUserName") = strUserName
-                .Rows(0).Item("POSDatabasePassword") = strPassword
+                .Rows(0).Item("POSDatabasePassword") = ProtectText(strPassword)
                 .Rows(0).Item("POSDatabaseIsIntegratedSecurity") = strIsIntegratedSecurity
-                .Rows(0).Item("POSDatabaseConnectionString") = strConnectionString
+                .Rows(0).Item("POSDatabaseConnectionString") = ProtectText(strConnectionString)
             End With
             lDS.AcceptChanges()
             lDS.WriteXml(Instance.DatasetFile)
@@ -900,9 +915,9 @@ Public Class SmartClientEmbeddedDB
                 lDR("DatabaseInstance") = strDatabaseInstanceName
                 lDR("DatabaseName") = strDatabaseName
                 lDR("DatabaseUserName") = strUserName
-                lDR("DatabasePassword") = strPassword
+                lDR("DatabasePassword") = ProtectText(strPassword)
                 lDR("DatabaseIsIntegratedSecurity") = strIsIntegratedSecurity
-                lDR("DatabaseConnectionString") = strConnectionString
+                lDR("DatabaseConnectionString") = ProtectText(strConnectionString)
                 lDT.Rows.Add(lDR)
                 lDT.AcceptChanges()
 
@@ -914,9 +929,9 @@ Public Class SmartClientEmbeddedDB
                     .Rows(0).Item("DatabaseInstance") = strDatabaseInstanceName
                     .Rows(0).Item("DatabaseName") = strDatabaseName
                     .Rows(0).Item("DatabaseUserName") = strUserName
-                    .Rows(0).Item("DatabasePassword") = strPassword
+                    .Rows(0).Item("DatabasePassword") = ProtectText(strPassword)
                     .Rows(0).Item("DatabaseIsIntegratedSecurity") = strIsIntegratedSecurity
-                    .Rows(0).Item("DatabaseConnectionString") = strConnectionString
+                    .Rows(0).Item("DatabaseConnectionString") = ProtectText(strConnectionString)
                 End With
                 lDS.AcceptChanges()
             End If

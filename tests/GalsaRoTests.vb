@@ -84,6 +84,8 @@ Public Class GalsaRoTests
         Dim saved = File.ReadAllText(SettingsFile)
         Assert.Contains("<LastDatabaseName>GALSARO</LastDatabaseName>", saved)
         Assert.Contains("<QuavilorCustomerCode>CUST-W</QuavilorCustomerCode>", saved)
+        ' The password is stored encrypted; Verify below logs in with what reopening reads back.
+        Assert.DoesNotContain("admin", saved)
         Using f As New int20240SetupWizard_Quavilor_GalsaRo
             f.Show()
             Application.DoEvents()
