@@ -23,7 +23,7 @@ Public Class SmartScriptGenerator
         CompID = ""
         StockID = ""
         StockUOMID = ""
-        POSPrice = ""
+        POSPrice = "0"
         ' The rows named AcCompanyID, AcStockID and AcStockUOMID must be present. If one is
         ' missing its variable stays empty, and the key comparisons below are written with no
         ' right-hand side.
@@ -41,7 +41,7 @@ Public Class SmartScriptGenerator
                 strSQL.AppendLine("")
             ElseIf colW("FileFieldName").ToString() = "StockPrice1" Then
                 ' StockPrice1 is held only for the per-location insert below, where it is written
-                ' as StockPOSPrice.
+                ' as StockPOSPrice. Without it, new location rows get the price 0.
                 POSPrice = "@" & colW("FileFieldColumn").ToString()
             ElseIf colW("FileFieldName").ToString() = "AcStockBrandID" Then
                 strSQL.AppendLine(GenerateStockBrandInsertScript(colW("FileFieldColumn").ToString()))

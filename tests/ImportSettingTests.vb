@@ -95,6 +95,16 @@ Public Class ImportSettingTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub StockProcedure_WithoutAPrice_GivesNewLocationsThePriceZero()
+        Using f = SettingScreen(Of int20041ImportSetting)("DEMO")
+            Dim table = CType(f.gvStock.DataSource, DataView).Table
+            table.Select("FileFieldName='StockPrice1'").Single()("IsUse") = "N"
+            Dim script = New SmartScriptGenerator().GenerateStockMasterProcedureInsertScript("P", table.Select("IsUse='Y'"), True)
+            Assert.Contains("@Company,@StockCode,@UOM,0, NEWID(),AcLocationID", script)
+        End Using
+    End Sub
+
     <Theory>
     <InlineData("no company", "Error: Please select a company first")>
     <InlineData("missing folder", "Error: The import path does not exists.")>
